@@ -83,14 +83,10 @@ Partial Public Class frmAltaTarifa
         End If
 
         ' Or is not short-circuiting, so all four codes are checked. A match on any one of them
-        ' hides the price and cost columns in both grids. Both grids must have columns named
-        ' Precio and coste, because a missing name returns Nothing and the Visible assignment
-        ' would throw.
+        ' hides the price column in both grids.
         If Autorizado.Contains("200") Or Autorizado.Contains("170") Or Autorizado.Contains("230") Or Autorizado.Contains("380") Then
             Me.gridProductos.Columns("Precio").Visible = False
-            Me.gridProductos.Columns("coste").Visible = False
             gridSeleccionados.Columns("Precio").Visible = False
-            gridSeleccionados.Columns("coste").Visible = False
         End If
 
         CargarUnProductoBoton()

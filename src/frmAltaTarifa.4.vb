@@ -20,7 +20,7 @@ Partial Public Class frmAltaTarifa
     Private Sub CargarCookie()
         'Obtengo todos los datos de la tarifa
         Dim datos As DataTableReader
-        Dim consulta As String = "SELECT * From ListaTarifa Where idLista = " + idTarifa.ToString()
+        Dim consulta As String = "SELECT * From ListaPrecios Where idLista = " + idTarifa.ToString()
         datos = bd.ConsultaBD_DataTableReader(consulta)
 
         If datos.Read() Then
@@ -46,18 +46,19 @@ Partial Public Class frmAltaTarifa
             ' The row just added is the last one, at index RowCount - 1, and its cells are filled
             ' by column name.
             Dim fila As DataGridViewRow = gridSeleccionados.Rows(gridSeleccionados.RowCount - 1)
-            fila.Cells("cat").Value = datos("TipoCategoria")
-            fila.Cells("idD").Value = datos("idCategoria")
-            fila.Cells("Referencia").Value = datos("Referencia")
-            fila.Cells("idL").Value = datos("ID")
+            fila.Cells(columna_c_producto).Value = datos("TipoCategoria")
+            fila.Cells(columna_cod_producto).Value = datos("idCategoria")
+            fila.Cells(columna_descripcion).Value = datos("Referencia")
+            fila.Cells(columna_precio).Value = datos("Precio")
+            fila.Cells(columna_c_producto).Value = datos("ID")
 
             If MotorBD.Contains("SqlServer") Or MotorBD.Contains("Access") Or MotorBD.Contains("MySql") Or MotorBD.Contains("SqLite") Then
                 ' Only values longer than four characters count as a code. For example, "ABCDE"
                 ' (length 5) triggers the lookup, while "NO" leaves the Imagen and Nombre cells
                 ' unset.
                 If datos("ConDescuento").ToString().Length > 4 Then
-                    fila.Cells("Imagen").Value = datos("ConDescuento")
-                    ' This calls the overload, which may overwrite the idD cell set above with the
+                    fila.Cells(DB_CODCABECERA).Value = datos("ConDescuento")
+                    ' This calls the overload, which may overwrite the code cell set above with the
                     ' joined row's IDcategoria.
                     CargarCookie(datos("ID"), datos("ConDescuento"), fila)
                 End If
@@ -84,7 +85,7 @@ Partial Public Class frmAltaTarifa
         datos = bd.ConsultaBD_DataTableReader(consulta)
         If datos.Read() Then
             fila.Cells("Nombre").Value = datos("Nombre")
-            fila.Cells("idD").Value = datos("IDcategoria")
+            fila.Cells(columna_cod_producto).Value = datos("IDcategoria")
         End If
 
     End Sub
@@ -121,8 +122,8 @@ Partial Public Class frmAltaTarifa
             'Es una lista nueva, generar codigo y guardarla.
             idTarifa = SiguienteCodigo()
 
-            registro = "Nombre='" & idTarifa & "'"
-            registro = registro & ",IDLista='" & Replace(lblNomTarifa.Text, "'", "''") & "'"
+            registro = "IDLista='" & idTarifa & "'"
+            registro = registro & ",Nombre='" & Replace(lblNomTarifa.Text, "'", "''") & "'"
             ' Fecha is today's date in the current culture's short format. The desde and hasta
             ' values are whatever text the labels hold.
             registro = registro & ",Fecha='" & DateTime.Now.ToShortDateString & "'"
@@ -135,17 +136,17 @@ Partial Public Class frmAltaTarifa
             ' When editing, the old header is deleted and inserted again with the same fields. The
             ' old detail rows are then deleted, and the loop below inserts the current ones in
             ' both branches.
-            bd.Delete_BD_Local("ListaPrecios", GestionRestaurante, EstadoRegistro, "Nombre='" & idTarifa)
+            bd.Delete_BD_Local("ListaPrecios", GestionRestaurante, EstadoRegistro, "IDLista='" & idTarifa & "'")
 
-            registro = "Nombre='" & idTarifa & "'"
-            registro = registro & ",IDLista='" & Replace(lblNomTarifa.Text, "'", "''") & "'"
+            registro = "IDLista='" & idTarifa & "'"
+            registro = registro & ",Nombre='" & Replace(lblNomTarifa.Text, "'", "''") & "'"
             registro = registro & ",Fecha='" & DateTime.Now.ToShortDateString & "'"
             registro = registro & ",desde='" & lblDesde.Text & "'"
             registro = registro & ",hasta='" & lblHasta.Text & "'"
             bd.Insert_BD_Local("ListaPrecios", registro, GestionRestaurante, EstadoRegistro, "")
 
             'Si existe la tarifa, borramos el anterior detalles y creamos los nuevos detalles en ListaDetalle
-            bd.Delete_BD_Local("ListaDetalle", GestionRestaurante, EstadoRegistro, "Nombre='" & idTarifa)
+            bd.Delete_BD_Local("ListaDetalle", GestionRestaurante, EstadoRegistro, "IDLista='" & idTarifa & "'")
 
         End If
 
@@ -153,12 +154,13 @@ Partial Public Class frmAltaTarifa
         ' written only for the same engines that CargarCookie reads it for.
         For Each fila As DataGridViewRow In gridSeleccionados.Rows
 
-            registro = "Nombre='" & idTarifa & "'"
-            registro = registro & ",TipoCategoria='" & fila.Cells("idL").Value & "'"
-            registro = registro & ",idCategoria='" & fila.Cells("idD").Value & "'"
+            registro = "IDLista='" & idTarifa & "'"
+            registro = registro & ",TipoCategoria='" & fila.Cells(columna_c_producto).Value & "'"
+            registro = registro & ",idCategoria='" & fila.Cells(columna_cod_producto).Value & "'"
+            registro = registro & ",Precio='" & fila.Cells(columna_precio).Value & "'"
 
             If MotorBD.Contains("SqlServer") Or MotorBD.Contains("Access") Or MotorBD.Contains("MySql") Or MotorBD.Contains("SqLite") Then
-                registro = registro & ",Referencia='" & Replace(Convert.ToString(fila.Cells("Referencia").Value), "'", "''") & "'"
+                registro = registro & ",Referencia='" & Replace(Convert.ToString(fila.Cells(columna_descripcion).Value), "'", "''") & "'"
             End If
 
             bd.Insert_BD_Local("ListaDetalle", registro, GestionRestaurante, EstadoRegistro, "")

@@ -150,7 +150,7 @@ Partial Public Class frmAltaTarifa
             If dr(bd_cProvColor).ToString.Length > 0 Then
                 ' The stored integer is read as an ARGB value and its alpha is forced to 255, so
                 ' the color is opaque.
-                colorProv = Color.FromArgb(255, Color.FromArgb(CInt(dr(bd_cProvColor))))
+                colorProv = Drawing.Color.FromArgb(255, Drawing.Color.FromArgb(CInt(dr(bd_cProvColor))))
             Else
                 ' _indice grows by 2 for every row, colored or not, so the result depends on row
                 ' position: 1002 Mod 4 = 2 gives Khaki, and 1004 Mod 4 = 0 matches no case and
@@ -206,13 +206,13 @@ Partial Public Class frmAltaTarifa
         Dim colorGrid As Color
         Select Case valor
             Case 1
-                colorGrid = Color.Aquamarine
+                colorGrid = Drawing.Color.Aquamarine
             Case 2
-                colorGrid = Color.Khaki
+                colorGrid = Drawing.Color.Khaki
             Case 3
-                colorGrid = Color.Coral
+                colorGrid = Drawing.Color.Coral
             Case 4
-                colorGrid = Color.Beige
+                colorGrid = Drawing.Color.Beige
         End Select
         Return colorGrid
     End Function

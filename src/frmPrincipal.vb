@@ -128,7 +128,7 @@ Public Class frmPrincipal
         Me.Close()
     End Sub
 
-    Private Sub ImagenTitulo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub ImagenTitulo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ImagenTitulo.Click
         If System.IO.File.Exists(Application.StartupPath & AbrirCarpetaSoftware() & LCase(Replace(lblTitulo.Text, ComentarioCarpeta(), "")) & ExtensionArchivo()) Then Process.Start(Application.StartupPath & AbrirCarpetaSoftware() & LCase(Replace(lblTitulo.Text, ComentarioCarpeta(), "")) & ExtensionArchivo())
     End Sub
 

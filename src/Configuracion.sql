@@ -1,0 +1,2 @@
+-- Schema of Configuracion.mdb: the machine's disk and processor identifiers.
+CREATE TABLE Equipo (Disco TEXT, Procesador TEXT);

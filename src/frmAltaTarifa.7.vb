@@ -1,0 +1,38 @@
+' The dialog's start-up: builds the controls, joins the grid's binding sources, and loads the
+' products, the supplier buttons and, when editing, the saved list.
+Partial Public Class frmAltaTarifa
+
+    Private Sub InicializarVariables()
+        InitializeComponent()
+        bs = New BindingSource
+        c9b2e60a630e731b3e51573ecef9eadf9 = bs
+    End Sub
+
+    ''' <summary>
+    ''' modo 1 loads the products and the supplier buttons.
+    ''' </summary>
+    Private Sub CargaInicial(ByVal modo As Integer)
+        Fill_Grid5()
+        Crear_Proveedores_Lista()
+    End Sub
+
+    ''' <summary>
+    ''' Starts with the products of every supplier, as the catch-all button shows them.
+    ''' </summary>
+    Private Sub CargarUnProductoBoton()
+        Filtrar_DataGridView(bd_cClaseComp, bd_blancoConNroCrist)
+    End Sub
+
+    Private Sub CargarConsultaSeleccionados()
+        If idTarifa <> 0 Then CargarCookie()
+    End Sub
+
+    Private Sub BuscarProductoPorCodigo()
+        Fill_Grid6()
+    End Sub
+
+    Private Sub BorrarFallosGrid()
+        Fill_Grid5()
+    End Sub
+
+End Class
