@@ -1,0 +1,130 @@
+' One test a job of the two windows, run by Main on the program's own databases beside it.
+Imports System.Reflection
+Imports ListasPrecios
+
+Module Pruebas
+    Private principal As frmPrincipal
+
+    Function Main() As Integer
+        Dim pasadas, fallidas As Integer
+        For Each prueba As MethodInfo In GetType(Pruebas).GetMethods(BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public)
+            If Not prueba.Name.StartsWith("Prueba_") Then Continue For
+            Try
+                prueba.Invoke(Nothing, Nothing)
+                pasadas += 1
+            Catch ex As TargetInvocationException
+                fallidas += 1
+                Console.WriteLine("FAIL " & prueba.Name & ": " & ex.InnerException.Message)
+            End Try
+        Next
+        Console.WriteLine(pasadas & " passed, " & fallidas & " failed")
+        Return IIf(fallidas = 0, 0, 1)
+    End Function
+
+    Private Sub Comprobar(ByVal condicion As Boolean, ByVal mensaje As String)
+        If Not condicion Then Throw New Exception(mensaje)
+    End Sub
+
+    Private Sub Pulsar(ByVal formulario As Object, ByVal manejador As String)
+        formulario.GetType.GetMethod(manejador, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(formulario, New Object() {Nothing, EventArgs.Empty})
+    End Sub
+
+    Private Function Sql(ByVal consulta As String) As Object
+        Dim lector As DataTableReader = cConexion.con.ConsultaBD_DataTableReader(consulta)
+        lector.Read()
+        Return lector(0)
+    End Function
+
+    ' Starts the main window as the program does, once for all tests.
+    Private Function Principal_() As frmPrincipal
+        If principal Is Nothing Then
+            principal = New frmPrincipal()
+            principal.Show()
+            cConexion.con.Insert_BD_Local("Productos", "c_codigo='A-P1',c_nombre='Manzana',c_proveedor='P1'", "", "", "")
+            cConexion.con.Insert_BD_Local("Productos", "c_codigo='B-P2',c_nombre='Pera',c_proveedor='P2'", "", "", "")
+            cConexion.con.Insert_BD_Local("Proveedores", "pv_codigo='P1',pv_nombre='Uno'", "", "", "")
+            cConexion.con.Insert_BD_Local("Proveedores", "pv_codigo='P2',pv_nombre='Dos'", "", "", "")
+        End If
+        Return principal
+    End Function
+
+    Private Function NuevaTarifa(ByVal nombre As String) As frmAltaTarifa
+        Principal_()
+        Dim dialogo As New frmAltaTarifa(0)
+        dialogo.Show()
+        dialogo.txtNomTarifa.Text = nombre
+        Pulsar(dialogo, "cmdAceptarNombre_Click")
+        dialogo.GetType.GetMethod("gridProductos_CellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogo, New Object() {Nothing, New DataGridViewCellEventArgs(0, 0)})
+        dialogo.txtNuevoPrecio.Text = "2,5"
+        Pulsar(dialogo, "cmdAceptarProducto_Click")
+        Return dialogo
+    End Function
+
+    Sub Prueba_GuardarListaLaMuestraEnPrincipal()
+        Dim dialogo As frmAltaTarifa = NuevaTarifa("Verano")
+        Pulsar(dialogo, "cmdAceptar_Click")
+        Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Verano'")
+        Comprobar(Sql("SELECT NumProductos FROM Tarifas WHERE identificador = " & id) = 1, "product count")
+        Comprobar(Sql("SELECT Precio FROM ListaDetalle WHERE IDLista = " & id) = "2,5", "price")
+        principal.GetType.GetMethod("CargarTarifas", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(principal, Nothing)
+        Dim nombres As New List(Of String)
+        For Each fila As DataGridViewRow In principal.gridPromosDescuentos.Rows
+            nombres.Add(fila.Cells("nombrePromo").Value)
+        Next
+        Comprobar(nombres.Contains("Verano"), "main grid lists the new list")
+    End Sub
+
+    Sub Prueba_ModificarCargaYReemplazaDetalles()
+        Pulsar(NuevaTarifa("Otoño"), "cmdAceptar_Click")
+        Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Otoño'")
+        Dim dialogo As New frmAltaTarifa(id)
+        dialogo.Show()
+        Comprobar(dialogo.lblNomTarifa.Text = "Otoño", "name label")
+        Comprobar(dialogo.gridSeleccionados.RowCount = 1 AndAlso dialogo.gridSeleccionados.Rows(0).Cells("Precio").Value = "2,5", "selected grid")
+        Pulsar(dialogo, "cmdAceptar_Click")
+        Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 1, "details replaced")
+        Comprobar(Sql("SELECT COUNT(*) FROM ListaPrecios WHERE IDLista = " & id) = 1, "header replaced")
+    End Sub
+
+    Sub Prueba_EliminarBorraCabeceraYLineas()
+        Pulsar(NuevaTarifa("Borrar"), "cmdAceptar_Click")
+        Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Borrar'")
+        For Each tabla As String In {"Tarifas", "LineasTarifas", "ArticulosTarifas"}
+            cConexion.con.Delete_BD_Local(tabla, cConexion.cTablaDestino, cConexion.campoclave, "Identificador = " & id)
+        Next
+        Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 0, "lines deleted")
+        Comprobar(Sql("SELECT COUNT(*) FROM Tarifas WHERE identificador = " & id) = 0, "header deleted")
+    End Sub
+
+    Sub Prueba_FiltrosDeNombreYProveedor()
+        Principal_()
+        Dim dialogo As New frmAltaTarifa(0)
+        dialogo.Show()
+        Comprobar(dialogo.Filtrar_DataGridView(NOMBRE_PRODUCTO, "Pera") = 1, "name filter")
+        Comprobar(dialogo.Filtrar_DataGridView(bd_cClaseComp, "P1") = 1, "supplier filter")
+        Comprobar(dialogo.Filtrar_DataGridView(bd_cClaseComp, bd_blancoConNroCrist) = 2, "catch-all shows every product")
+        Comprobar(dialogo.panelProveedores.Controls.Count = 3, "catch-all and one button per supplier")
+    End Sub
+
+    Sub Prueba_RegistroConComillas()
+        Principal_()
+        cConexion.con.Insert_BD_Local("ListaPrecios", "IDLista='900',Nombre='O''Brien, y=''x'''", "", "", "")
+        Comprobar(Sql("SELECT Nombre FROM ListaPrecios WHERE IDLista = 900") = "O'Brien, y='x'", "quoted values")
+    End Sub
+
+    Sub Prueba_PrecioSoloNumerico()
+        Dim caja As New TextBox With {.Text = "2" & Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator & "55"}
+        caja.SelectionStart = caja.Text.Length
+        Dim comprobar_ As New Utilidades.Comprobaciones
+        Comprobar(comprobar_.textoNumerico("a"c, caja, 2) = Chr(0), "letter refused")
+        Comprobar(comprobar_.textoNumerico("7"c, caja, 2) = Chr(0), "third decimal refused")
+        caja.SelectionStart = 0
+        Comprobar(comprobar_.textoNumerico("7"c, caja, 2) = "7"c, "digit before separator")
+    End Sub
+
+    Sub Prueba_ColoresSeGuardanPorEquipo()
+        Dim formulario As frmPrincipal = Principal_()
+        Pulsar(formulario, "fr_Zoom2_Click")
+        Comprobar(formulario.fr_cabecera.BackColor = Drawing.Color.SteelBlue AndAlso Sql("SELECT Indice FROM Colores") = 1, "scheme changed and kept")
+    End Sub
+End Module
