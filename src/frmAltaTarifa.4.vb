@@ -2,7 +2,7 @@
 ' a header row plus one detail row per grid row to the local database. The idTarifa field ties the
 ' steps together: zero means a new list, and otherwise CargarCookie loads that list into the
 ' labels and grid. The labels, not the input controls, hold the values that are saved:
-' cmdAceptarNombre copies the name and dates into them and hides the input panels, and cmdAceptar
+' cmdAceptarNombre copies the name and dates into them and hides the name step, and cmdAceptar
 ' then calls CrearTarifa, which reads the labels and every grid row.
 Imports Utilidades
 Imports ConfRegional
@@ -27,6 +27,8 @@ Partial Public Class frmAltaTarifa
             lblNomTarifa.Text = datos("Nombre")
             lblDesde.Text = Format(datos("desde"), "dd/MM/yyyy")
             lblHasta.Text = Format(datos("hasta"), "dd/MM/yyyy")
+            ' Editing starts on the products step, with the saved name and dates.
+            frHijo.Visible = False
         End If
 
         Dim consultaDetalle As String = "Select * from ListaDetalle where idLista = " + idTarifa.ToString()
@@ -194,8 +196,8 @@ Partial Public Class frmAltaTarifa
     End Sub
 
     ''' <summary>
-    ''' Copies the inputs into the labels that CrearTarifa later reads, then hides both panels. The
-    ''' 0 converts to False.
+    ''' Copies the inputs into the labels that CrearTarifa later reads, then hides the name step and
+    ''' leaves the products step on screen. The 0 converts to False.
     ''' </summary>
     Private Sub cmdAceptarNombre_Click(sender As Object, e As EventArgs) Handles cmdAceptarNombre.Click
         lblNomTarifa.Text = txtNomTarifa.Text
@@ -203,7 +205,7 @@ Partial Public Class frmAltaTarifa
         lblHasta.Text = dtpHasta.Value.ToShortDateString
 
         frHijo.Visible = 0
-        frProductos.Visible = 0
+        frProductos.Visible = True
 
     End Sub
 

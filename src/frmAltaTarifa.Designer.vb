@@ -124,20 +124,20 @@ Partial Class frmAltaTarifa
         'fr_cabecera
         '
         Me.fr_cabecera.BackColor = System.Drawing.SystemColors.ControlText
+        Me.fr_cabecera.Controls.Add(Me.frHijo)
         Me.fr_cabecera.Controls.Add(Me.frProductos)
         Me.fr_cabecera.Controls.Add(Me.ImagenTitulo)
         Me.fr_cabecera.Controls.Add(Me.lblTitulo)
         Me.fr_cabecera.Controls.Add(Me.Frame4)
         Me.fr_cabecera.Controls.Add(Me.Bandera)
-        Me.fr_cabecera.Controls.Add(Me.frHijo)
         Me.fr_cabecera.Controls.Add(Me.LblInfo_Zoom2)
         Me.fr_cabecera.Controls.Add(Me.lblInfo_bandera)
         Me.fr_cabecera.Controls.Add(Me.LblInfo_Zoom1)
         Me.fr_cabecera.Controls.Add(Me.LblInfo_Zoom4)
         Me.fr_cabecera.Controls.Add(Me.LblInfo_Zoom3)
-        Me.fr_cabecera.Location = New System.Drawing.Point(16, 20)
+        Me.fr_cabecera.Location = New System.Drawing.Point(0, 0)
         Me.fr_cabecera.Name = "fr_cabecera"
-        Me.fr_cabecera.Size = New System.Drawing.Size(1920, 1080)
+        Me.fr_cabecera.Size = New System.Drawing.Size(900, 600)
         Me.fr_cabecera.TabIndex = 32
         '
         'frProductos
@@ -163,9 +163,9 @@ Partial Class frmAltaTarifa
         Me.frProductos.Controls.Add(Me.gridProductos)
         Me.frProductos.Controls.Add(Me.frBusquedas)
         Me.frProductos.Controls.Add(Me.BotonAyuda1)
-        Me.frProductos.Location = New System.Drawing.Point(36, 40)
+        Me.frProductos.Location = New System.Drawing.Point(10, 50)
         Me.frProductos.Name = "frProductos"
-        Me.frProductos.Size = New System.Drawing.Size(1844, 988)
+        Me.frProductos.Size = New System.Drawing.Size(880, 540)
         Me.frProductos.TabIndex = 52
         Me.frProductos.Visible = False
         '
@@ -181,17 +181,17 @@ Partial Class frmAltaTarifa
         Me.frNuevoProducto.Controls.Add(Me.txtPrecioStandar)
         Me.frNuevoProducto.Controls.Add(Me.Label16)
         Me.frNuevoProducto.Controls.Add(Me.Label15)
-        Me.frNuevoProducto.Location = New System.Drawing.Point(72, 76)
+        Me.frNuevoProducto.Location = New System.Drawing.Point(500, 10)
         Me.frNuevoProducto.Name = "frNuevoProducto"
-        Me.frNuevoProducto.Size = New System.Drawing.Size(80, 84)
+        Me.frNuevoProducto.Size = New System.Drawing.Size(370, 300)
         Me.frNuevoProducto.TabIndex = 88
         Me.frNuevoProducto.Visible = False
         '
         'BotonAyuda2
         '
-        Me.BotonAyuda2.Location = New System.Drawing.Point(96, 100)
+        Me.BotonAyuda2.Location = New System.Drawing.Point(10, 245)
         Me.BotonAyuda2.Name = "BotonAyuda2"
-        Me.BotonAyuda2.Size = New System.Drawing.Size(104, 108)
+        Me.BotonAyuda2.Size = New System.Drawing.Size(45, 45)
         Me.BotonAyuda2.TabIndex = 112
         Me.BotonAyuda2.WebAyuda = Nothing
         '
@@ -201,9 +201,9 @@ Partial Class frmAltaTarifa
         Me.frTallas.Controls.Add(Me.lblTalla)
         Me.frTallas.Controls.Add(Me.Label20)
         Me.frTallas.Controls.Add(Me.lblColor)
-        Me.frTallas.Location = New System.Drawing.Point(116, 120)
+        Me.frTallas.Location = New System.Drawing.Point(10, 115)
         Me.frTallas.Name = "frTallas"
-        Me.frTallas.Size = New System.Drawing.Size(124, 128)
+        Me.frTallas.Size = New System.Drawing.Size(350, 50)
         Me.frTallas.TabIndex = 132
         Me.frTallas.Visible = False
         '
@@ -211,9 +211,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label18.AutoSize = True
         Me.Label18.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label18.Location = New System.Drawing.Point(160, 164)
+        Me.Label18.Location = New System.Drawing.Point(180, 5)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(168, 172)
+        Me.Label18.Size = New System.Drawing.Size(45, 16)
         Me.Label18.TabIndex = 176
         Me.Label18.Text = "Color"
         '
@@ -222,9 +222,9 @@ Partial Class frmAltaTarifa
         Me.lblTalla.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTalla.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblTalla.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblTalla.Location = New System.Drawing.Point(200, 204)
+        Me.lblTalla.Location = New System.Drawing.Point(55, 2)
         Me.lblTalla.Name = "lblTalla"
-        Me.lblTalla.Size = New System.Drawing.Size(208, 212)
+        Me.lblTalla.Size = New System.Drawing.Size(100, 25)
         Me.lblTalla.TabIndex = 216
         Me.lblTalla.Text = "00"
         '
@@ -232,9 +232,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label20.AutoSize = True
         Me.Label20.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label20.Location = New System.Drawing.Point(240, 244)
+        Me.Label20.Location = New System.Drawing.Point(5, 5)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(248, 252)
+        Me.Label20.Size = New System.Drawing.Size(45, 16)
         Me.Label20.TabIndex = 256
         Me.Label20.Text = "Talla"
         '
@@ -243,9 +243,9 @@ Partial Class frmAltaTarifa
         Me.lblColor.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblColor.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblColor.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblColor.Location = New System.Drawing.Point(280, 284)
+        Me.lblColor.Location = New System.Drawing.Point(230, 2)
         Me.lblColor.Name = "lblColor"
-        Me.lblColor.Size = New System.Drawing.Size(288, 292)
+        Me.lblColor.Size = New System.Drawing.Size(100, 25)
         Me.lblColor.TabIndex = 296
         Me.lblColor.Text = "000"
         '
@@ -255,18 +255,18 @@ Partial Class frmAltaTarifa
         Me.Panel2.Controls.Add(Me.lblCodProducto)
         Me.Panel2.Controls.Add(Me.Label9)
         Me.Panel2.Controls.Add(Me.lblNomProducto)
-        Me.Panel2.Location = New System.Drawing.Point(300, 304)
+        Me.Panel2.Location = New System.Drawing.Point(10, 10)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(308, 312)
+        Me.Panel2.Size = New System.Drawing.Size(350, 100)
         Me.Panel2.TabIndex = 316
         '
         'Label12
         '
         Me.Label12.AutoSize = True
         Me.Label12.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label12.Location = New System.Drawing.Point(340, 344)
+        Me.Label12.Location = New System.Drawing.Point(5, 5)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(348, 352)
+        Me.Label12.Size = New System.Drawing.Size(100, 16)
         Me.Label12.TabIndex = 356
         Me.Label12.Text = "Cod Producto"
         '
@@ -275,9 +275,9 @@ Partial Class frmAltaTarifa
         Me.lblCodProducto.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCodProducto.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblCodProducto.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblCodProducto.Location = New System.Drawing.Point(380, 384)
+        Me.lblCodProducto.Location = New System.Drawing.Point(5, 22)
         Me.lblCodProducto.Name = "lblCodProducto"
-        Me.lblCodProducto.Size = New System.Drawing.Size(388, 392)
+        Me.lblCodProducto.Size = New System.Drawing.Size(340, 25)
         Me.lblCodProducto.TabIndex = 396
         Me.lblCodProducto.Text = "123000145589180"
         '
@@ -285,9 +285,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label9.AutoSize = True
         Me.Label9.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.Location = New System.Drawing.Point(420, 424)
+        Me.Label9.Location = New System.Drawing.Point(5, 50)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(428, 432)
+        Me.Label9.Size = New System.Drawing.Size(60, 16)
         Me.Label9.TabIndex = 436
         Me.Label9.Text = "Nombre"
         '
@@ -296,9 +296,9 @@ Partial Class frmAltaTarifa
         Me.lblNomProducto.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblNomProducto.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblNomProducto.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblNomProducto.Location = New System.Drawing.Point(460, 464)
+        Me.lblNomProducto.Location = New System.Drawing.Point(5, 67)
         Me.lblNomProducto.Name = "lblNomProducto"
-        Me.lblNomProducto.Size = New System.Drawing.Size(468, 472)
+        Me.lblNomProducto.Size = New System.Drawing.Size(340, 25)
         Me.lblNomProducto.TabIndex = 476
         Me.lblNomProducto.Text = "Sofa Chippendal"
         '
@@ -309,9 +309,9 @@ Partial Class frmAltaTarifa
         Me.cmdCancelarProducto.Font = New System.Drawing.Font("Arial", 9.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdCancelarProducto.Image = CType(resources.GetObject("cmdCancelarProducto.Image"), System.Drawing.Image)
         Me.cmdCancelarProducto.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdCancelarProducto.Location = New System.Drawing.Point(516, 520)
+        Me.cmdCancelarProducto.Location = New System.Drawing.Point(240, 245)
         Me.cmdCancelarProducto.Name = "cmdCancelarProducto"
-        Me.cmdCancelarProducto.Size = New System.Drawing.Size(524, 528)
+        Me.cmdCancelarProducto.Size = New System.Drawing.Size(120, 45)
         Me.cmdCancelarProducto.TabIndex = 532
         Me.cmdCancelarProducto.Text = "Cancelar"
         Me.cmdCancelarProducto.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -325,9 +325,9 @@ Partial Class frmAltaTarifa
         Me.cmdAceptarProducto.Font = New System.Drawing.Font("Arial", 9.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdAceptarProducto.Image = CType(resources.GetObject("cmdAceptarProducto.Image"), System.Drawing.Image)
         Me.cmdAceptarProducto.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdAceptarProducto.Location = New System.Drawing.Point(584, 588)
+        Me.cmdAceptarProducto.Location = New System.Drawing.Point(110, 245)
         Me.cmdAceptarProducto.Name = "cmdAceptarProducto"
-        Me.cmdAceptarProducto.Size = New System.Drawing.Size(592, 596)
+        Me.cmdAceptarProducto.Size = New System.Drawing.Size(120, 45)
         Me.cmdAceptarProducto.TabIndex = 600
         Me.cmdAceptarProducto.Text = "Aceptar"
         Me.cmdAceptarProducto.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -338,9 +338,9 @@ Partial Class frmAltaTarifa
         '
         Me.txtNuevoPrecio.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtNuevoPrecio.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtNuevoPrecio.Location = New System.Drawing.Point(636, 640)
+        Me.txtNuevoPrecio.Location = New System.Drawing.Point(150, 202)
         Me.txtNuevoPrecio.Name = "txtNuevoPrecio"
-        Me.txtNuevoPrecio.Size = New System.Drawing.Size(644, 648)
+        Me.txtNuevoPrecio.Size = New System.Drawing.Size(200, 22)
         Me.txtNuevoPrecio.TabIndex = 652
         Me.txtNuevoPrecio.Text = "345 €"
         Me.txtNuevoPrecio.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -349,10 +349,10 @@ Partial Class frmAltaTarifa
         '
         Me.txtPrecioStandar.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtPrecioStandar.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtPrecioStandar.Location = New System.Drawing.Point(680, 684)
+        Me.txtPrecioStandar.Location = New System.Drawing.Point(150, 172)
         Me.txtPrecioStandar.Name = "txtPrecioStandar"
         Me.txtPrecioStandar.ReadOnly = True
-        Me.txtPrecioStandar.Size = New System.Drawing.Size(688, 692)
+        Me.txtPrecioStandar.Size = New System.Drawing.Size(200, 22)
         Me.txtPrecioStandar.TabIndex = 696
         Me.txtPrecioStandar.Text = "345 €"
         Me.txtPrecioStandar.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -361,9 +361,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label16.AutoSize = True
         Me.Label16.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label16.Location = New System.Drawing.Point(704, 704)
+        Me.Label16.Location = New System.Drawing.Point(10, 175)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(712, 720)
+        Me.Label16.Size = New System.Drawing.Size(130, 16)
         Me.Label16.TabIndex = 744
         Me.Label16.Text = "Precio estándar"
         '
@@ -371,9 +371,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label15.AutoSize = True
         Me.Label15.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.Location = New System.Drawing.Point(748, 748)
+        Me.Label15.Location = New System.Drawing.Point(10, 205)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(756, 764)
+        Me.Label15.Size = New System.Drawing.Size(130, 16)
         Me.Label15.TabIndex = 784
         Me.Label15.Text = "Nuevo Precio"
         '
@@ -381,9 +381,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label17.AutoSize = True
         Me.Label17.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label17.Location = New System.Drawing.Point(788, 788)
+        Me.Label17.Location = New System.Drawing.Point(650, 10)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(796, 804)
+        Me.Label17.Size = New System.Drawing.Size(40, 16)
         Me.Label17.TabIndex = 824
         Me.Label17.Text = "asta"
         '
@@ -394,9 +394,9 @@ Partial Class frmAltaTarifa
         Me.cmdAceptarFechas.Image = CType(resources.GetObject("cmdAceptarFechas.Image"), System.Drawing.Image)
         Me.cmdAceptarFechas.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmdAceptarFechas.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdAceptarFechas.Location = New System.Drawing.Point(836, 844)
+        Me.cmdAceptarFechas.Location = New System.Drawing.Point(540, 5)
         Me.cmdAceptarFechas.Name = "cmdAceptarFechas"
-        Me.cmdAceptarFechas.Size = New System.Drawing.Size(848, 852)
+        Me.cmdAceptarFechas.Size = New System.Drawing.Size(100, 28)
         Me.cmdAceptarFechas.TabIndex = 856
         Me.cmdAceptarFechas.Text = "Aceptar"
         Me.cmdAceptarFechas.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -409,9 +409,9 @@ Partial Class frmAltaTarifa
         Me.dtpHastaAux.CustomFormat = ""
         Me.dtpHastaAux.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpHastaAux.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.dtpHastaAux.Location = New System.Drawing.Point(880, 896)
+        Me.dtpHastaAux.Location = New System.Drawing.Point(450, 8)
         Me.dtpHastaAux.Name = "dtpHastaAux"
-        Me.dtpHastaAux.Size = New System.Drawing.Size(904, 908)
+        Me.dtpHastaAux.Size = New System.Drawing.Size(80, 20)
         Me.dtpHastaAux.TabIndex = 912
         Me.dtpHastaAux.Visible = False
         '
@@ -421,9 +421,9 @@ Partial Class frmAltaTarifa
         Me.dtpDesdeAux.CustomFormat = ""
         Me.dtpDesdeAux.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDesdeAux.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.dtpDesdeAux.Location = New System.Drawing.Point(944, 948)
+        Me.dtpDesdeAux.Location = New System.Drawing.Point(345, 8)
         Me.dtpDesdeAux.Name = "dtpDesdeAux"
-        Me.dtpDesdeAux.Size = New System.Drawing.Size(952, 956)
+        Me.dtpDesdeAux.Size = New System.Drawing.Size(80, 20)
         Me.dtpDesdeAux.TabIndex = 960
         Me.dtpDesdeAux.Visible = False
         '
@@ -434,9 +434,9 @@ Partial Class frmAltaTarifa
         Me.cmdCambiarFechas.Image = CType(resources.GetObject("cmdCambiarFechas.Image"), System.Drawing.Image)
         Me.cmdCambiarFechas.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmdCambiarFechas.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdCambiarFechas.Location = New System.Drawing.Point(980, 984)
+        Me.cmdCambiarFechas.Location = New System.Drawing.Point(540, 5)
         Me.cmdCambiarFechas.Name = "cmdCambiarFechas"
-        Me.cmdCambiarFechas.Size = New System.Drawing.Size(988, 992)
+        Me.cmdCambiarFechas.Size = New System.Drawing.Size(100, 28)
         Me.cmdCambiarFechas.TabIndex = 996
         Me.cmdCambiarFechas.Text = "Cambiar"
         Me.cmdCambiarFechas.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -446,9 +446,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label14.AutoSize = True
         Me.Label14.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label14.Location = New System.Drawing.Point(1028, 1032)
+        Me.Label14.Location = New System.Drawing.Point(430, 10)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(1036, 1040)
+        Me.Label14.Size = New System.Drawing.Size(15, 16)
         Me.Label14.TabIndex = 1044
         Me.Label14.Text = "í"
         '
@@ -456,9 +456,9 @@ Partial Class frmAltaTarifa
         '
         Me.lblHasta.AutoSize = True
         Me.lblHasta.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblHasta.Location = New System.Drawing.Point(1068, 1072)
+        Me.lblHasta.Location = New System.Drawing.Point(450, 12)
         Me.lblHasta.Name = "lblHasta"
-        Me.lblHasta.Size = New System.Drawing.Size(1076, 1080)
+        Me.lblHasta.Size = New System.Drawing.Size(70, 13)
         Me.lblHasta.TabIndex = 1084
         Me.lblHasta.Text = "Hasta"
         '
@@ -466,9 +466,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label13.AutoSize = True
         Me.Label13.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label13.Location = New System.Drawing.Point(1108, 1112)
+        Me.Label13.Location = New System.Drawing.Point(325, 10)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(1116, 1120)
+        Me.Label13.Size = New System.Drawing.Size(15, 16)
         Me.Label13.TabIndex = 1124
         Me.Label13.Text = "í"
         '
@@ -476,9 +476,9 @@ Partial Class frmAltaTarifa
         '
         Me.lblDesde.AutoSize = True
         Me.lblDesde.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblDesde.Location = New System.Drawing.Point(1148, 1152)
+        Me.lblDesde.Location = New System.Drawing.Point(345, 12)
         Me.lblDesde.Name = "lblDesde"
-        Me.lblDesde.Size = New System.Drawing.Size(1156, 1160)
+        Me.lblDesde.Size = New System.Drawing.Size(70, 13)
         Me.lblDesde.TabIndex = 1164
         Me.lblDesde.Text = "Hasta"
         '
@@ -486,9 +486,9 @@ Partial Class frmAltaTarifa
         '
         Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(1188, 1192)
+        Me.Label2.Location = New System.Drawing.Point(10, 10)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(1196, 1200)
+        Me.Label2.Size = New System.Drawing.Size(50, 16)
         Me.Label2.TabIndex = 1204
         Me.Label2.Text = "Tarifa:"
         '
@@ -497,9 +497,9 @@ Partial Class frmAltaTarifa
         Me.lblNomTarifa.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
         Me.lblNomTarifa.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblNomTarifa.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblNomTarifa.Location = New System.Drawing.Point(1220, 1224)
+        Me.lblNomTarifa.Location = New System.Drawing.Point(65, 5)
         Me.lblNomTarifa.Name = "lblNomTarifa"
-        Me.lblNomTarifa.Size = New System.Drawing.Size(1228, 1232)
+        Me.lblNomTarifa.Size = New System.Drawing.Size(250, 25)
         Me.lblNomTarifa.TabIndex = 1236
         Me.lblNomTarifa.Text = "Tarifa 2020"
         Me.lblNomTarifa.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -533,12 +533,12 @@ Partial Class frmAltaTarifa
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.gridSeleccionados.DefaultCellStyle = DataGridViewCellStyle2
         Me.gridSeleccionados.GridColor = System.Drawing.Color.WhiteSmoke
-        Me.gridSeleccionados.Location = New System.Drawing.Point(1356, 1360)
+        Me.gridSeleccionados.Location = New System.Drawing.Point(500, 40)
         Me.gridSeleccionados.Name = "gridSeleccionados"
         Me.gridSeleccionados.ReadOnly = True
         Me.gridSeleccionados.RowHeadersVisible = False
         Me.gridSeleccionados.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.gridSeleccionados.Size = New System.Drawing.Size(1376, 1380)
+        Me.gridSeleccionados.Size = New System.Drawing.Size(370, 430)
         Me.gridSeleccionados.TabIndex = 1384
         '
         'codCliSeleccionado
@@ -607,9 +607,9 @@ Partial Class frmAltaTarifa
         'fr_SeparacionH2
         '
         Me.fr_SeparacionH2.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.fr_SeparacionH2.Location = New System.Drawing.Point(1476, 1480)
+        Me.fr_SeparacionH2.Location = New System.Drawing.Point(500, 478)
         Me.fr_SeparacionH2.Name = "fr_SeparacionH2"
-        Me.fr_SeparacionH2.Size = New System.Drawing.Size(1484, 1488)
+        Me.fr_SeparacionH2.Size = New System.Drawing.Size(370, 2)
         Me.fr_SeparacionH2.TabIndex = 1492
         '
         'cmdCancelarDescuento
@@ -619,9 +619,9 @@ Partial Class frmAltaTarifa
         Me.cmdCancelarDescuento.Font = New System.Drawing.Font("Arial", 9.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdCancelarDescuento.Image = CType(resources.GetObject("cmdCancelarDescuento.Image"), System.Drawing.Image)
         Me.cmdCancelarDescuento.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdCancelarDescuento.Location = New System.Drawing.Point(1532, 1536)
+        Me.cmdCancelarDescuento.Location = New System.Drawing.Point(750, 487)
         Me.cmdCancelarDescuento.Name = "cmdCancelarDescuento"
-        Me.cmdCancelarDescuento.Size = New System.Drawing.Size(1540, 1544)
+        Me.cmdCancelarDescuento.Size = New System.Drawing.Size(120, 45)
         Me.cmdCancelarDescuento.TabIndex = 1548
         Me.cmdCancelarDescuento.Text = "Cancelar"
         Me.cmdCancelarDescuento.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
@@ -631,9 +631,9 @@ Partial Class frmAltaTarifa
         '
         Me.Panel1.Controls.Add(Me.Label1)
         Me.Panel1.Controls.Add(Me.panelProveedores)
-        Me.Panel1.Location = New System.Drawing.Point(1560, 1564)
+        Me.Panel1.Location = New System.Drawing.Point(10, 390)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(1568, 1572)
+        Me.Panel1.Size = New System.Drawing.Size(480, 142)
         Me.Panel1.TabIndex = 1576
         '
         'Label1
@@ -642,9 +642,9 @@ Partial Class frmAltaTarifa
         Me.Label1.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.Label1.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label1.Location = New System.Drawing.Point(1592, 1596)
+        Me.Label1.Location = New System.Drawing.Point(5, 3)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(1600, 1604)
+        Me.Label1.Size = New System.Drawing.Size(140, 16)
         Me.Label1.TabIndex = 1608
         Me.Label1.Text = "Filtro por proveedor:"
         '
@@ -656,13 +656,13 @@ Partial Class frmAltaTarifa
         Me.panelProveedores.ColorVisible = True
         Me.panelProveedores.FlechaDerVisible = True
         Me.panelProveedores.FlechaIzqVisible = True
-        Me.panelProveedores.Location = New System.Drawing.Point(1628, 1632)
+        Me.panelProveedores.Location = New System.Drawing.Point(5, 22)
         Me.panelProveedores.MovimientoActivado = True
         Me.panelProveedores.MovimientoVisible = True
         Me.panelProveedores.Name = "panelProveedores"
         Me.panelProveedores.NumColumnasPanelInterno = 25
         Me.panelProveedores.NumFilasPanelInterno = 6
-        Me.panelProveedores.Size = New System.Drawing.Size(1652, 1656)
+        Me.panelProveedores.Size = New System.Drawing.Size(470, 115)
         Me.panelProveedores.TabIndex = 1660
         '
         'cmdAceptar
@@ -672,9 +672,9 @@ Partial Class frmAltaTarifa
         Me.cmdAceptar.Font = New System.Drawing.Font("Arial", 9.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdAceptar.Image = CType(resources.GetObject("cmdAceptar.Image"), System.Drawing.Image)
         Me.cmdAceptar.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdAceptar.Location = New System.Drawing.Point(1700, 1704)
+        Me.cmdAceptar.Location = New System.Drawing.Point(620, 487)
         Me.cmdAceptar.Name = "cmdAceptar"
-        Me.cmdAceptar.Size = New System.Drawing.Size(1708, 1712)
+        Me.cmdAceptar.Size = New System.Drawing.Size(120, 45)
         Me.cmdAceptar.TabIndex = 1716
         Me.cmdAceptar.Text = "Aceptar"
         Me.cmdAceptar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
@@ -709,12 +709,12 @@ Partial Class frmAltaTarifa
         DataGridViewCellStyle6.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.gridProductos.DefaultCellStyle = DataGridViewCellStyle6
         Me.gridProductos.GridColor = System.Drawing.Color.WhiteSmoke
-        Me.gridProductos.Location = New System.Drawing.Point(1852, 1856)
+        Me.gridProductos.Location = New System.Drawing.Point(10, 120)
         Me.gridProductos.Name = "gridProductos"
         Me.gridProductos.ReadOnly = True
         Me.gridProductos.RowHeadersVisible = False
         Me.gridProductos.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.gridProductos.Size = New System.Drawing.Size(1872, 1876)
+        Me.gridProductos.Size = New System.Drawing.Size(480, 265)
         Me.gridProductos.TabIndex = 1880
         '
         'CodigoCliente
@@ -816,9 +816,9 @@ Partial Class frmAltaTarifa
         Me.frBusquedas.Controls.Add(Me.Label6)
         Me.frBusquedas.Controls.Add(Me.Label5)
         Me.frBusquedas.Controls.Add(Me.Label4)
-        Me.frBusquedas.Location = New System.Drawing.Point(1996, 2000)
+        Me.frBusquedas.Location = New System.Drawing.Point(10, 40)
         Me.frBusquedas.Name = "frBusquedas"
-        Me.frBusquedas.Size = New System.Drawing.Size(2004, 2008)
+        Me.frBusquedas.Size = New System.Drawing.Size(480, 75)
         Me.frBusquedas.TabIndex = 2012
         '
         'Label8
@@ -827,9 +827,9 @@ Partial Class frmAltaTarifa
         Me.Label8.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.Label8.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label8.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label8.Location = New System.Drawing.Point(2028, 2032)
+        Me.Label8.Location = New System.Drawing.Point(250, 28)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(2036, 2040)
+        Me.Label8.Size = New System.Drawing.Size(60, 16)
         Me.Label8.TabIndex = 2044
         Me.Label8.Text = "Sección:"
         '
@@ -837,20 +837,20 @@ Partial Class frmAltaTarifa
         '
         Me.ct_buscar_n.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.ct_buscar_n.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ct_buscar_n.Location = New System.Drawing.Point(2056, 2060)
+        Me.ct_buscar_n.Location = New System.Drawing.Point(75, 27)
         Me.ct_buscar_n.MaxLength = 30
         Me.ct_buscar_n.Name = "ct_buscar_n"
-        Me.ct_buscar_n.Size = New System.Drawing.Size(2068, 2072)
+        Me.ct_buscar_n.Size = New System.Drawing.Size(160, 16)
         Me.ct_buscar_n.TabIndex = 2076
         '
         'ct_buscar_c
         '
         Me.ct_buscar_c.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.ct_buscar_c.Font = New System.Drawing.Font("Arial", 10.0!)
-        Me.ct_buscar_c.Location = New System.Drawing.Point(2088, 2092)
+        Me.ct_buscar_c.Location = New System.Drawing.Point(320, 27)
         Me.ct_buscar_c.MaxLength = 10
         Me.ct_buscar_c.Name = "ct_buscar_c"
-        Me.ct_buscar_c.Size = New System.Drawing.Size(2100, 2104)
+        Me.ct_buscar_c.Size = New System.Drawing.Size(150, 16)
         Me.ct_buscar_c.TabIndex = 2108
         '
         'Label7
@@ -859,9 +859,9 @@ Partial Class frmAltaTarifa
         Me.Label7.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Label7.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label7.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label7.Location = New System.Drawing.Point(2128, 2132)
+        Me.Label7.Location = New System.Drawing.Point(5, 3)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(2136, 2140)
+        Me.Label7.Size = New System.Drawing.Size(80, 16)
         Me.Label7.TabIndex = 2144
         Me.Label7.Text = "Búsquedas"
         '
@@ -871,9 +871,9 @@ Partial Class frmAltaTarifa
         Me.Label6.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Label6.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label6.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label6.Location = New System.Drawing.Point(2164, 2168)
+        Me.Label6.Location = New System.Drawing.Point(75, 53)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(2172, 2176)
+        Me.Label6.Size = New System.Drawing.Size(110, 13)
         Me.Label6.TabIndex = 2180
         Me.Label6.Text = "(Columna Precio)"
         '
@@ -883,9 +883,9 @@ Partial Class frmAltaTarifa
         Me.Label5.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.Label5.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label5.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label5.Location = New System.Drawing.Point(2196, 2200)
+        Me.Label5.Location = New System.Drawing.Point(5, 52)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(2204, 2208)
+        Me.Label5.Size = New System.Drawing.Size(45, 16)
         Me.Label5.TabIndex = 2212
         Me.Label5.Text = "Color:"
         '
@@ -895,17 +895,17 @@ Partial Class frmAltaTarifa
         Me.Label4.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.Label4.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label4.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label4.Location = New System.Drawing.Point(2228, 2232)
+        Me.Label4.Location = New System.Drawing.Point(5, 28)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(2236, 2240)
+        Me.Label4.Size = New System.Drawing.Size(60, 16)
         Me.Label4.TabIndex = 2244
         Me.Label4.Text = "Nombre:"
         '
         'BotonAyuda1
         '
-        Me.BotonAyuda1.Location = New System.Drawing.Point(2248, 2252)
+        Me.BotonAyuda1.Location = New System.Drawing.Point(500, 487)
         Me.BotonAyuda1.Name = "BotonAyuda1"
-        Me.BotonAyuda1.Size = New System.Drawing.Size(2256, 2260)
+        Me.BotonAyuda1.Size = New System.Drawing.Size(45, 45)
         Me.BotonAyuda1.TabIndex = 2264
         Me.BotonAyuda1.WebAyuda = Nothing
         '
@@ -915,9 +915,9 @@ Partial Class frmAltaTarifa
         Me.ImagenTitulo.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.ImagenTitulo.Image = CType(resources.GetObject("ImagenTitulo.Image"), System.Drawing.Image)
         Me.ImagenTitulo.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.ImagenTitulo.Location = New System.Drawing.Point(2276, 2280)
+        Me.ImagenTitulo.Location = New System.Drawing.Point(10, 5)
         Me.ImagenTitulo.Name = "ImagenTitulo"
-        Me.ImagenTitulo.Size = New System.Drawing.Size(2284, 2288)
+        Me.ImagenTitulo.Size = New System.Drawing.Size(40, 40)
         Me.ImagenTitulo.TabIndex = 2292
         Me.ImagenTitulo.UseVisualStyleBackColor = False
         '
@@ -927,9 +927,9 @@ Partial Class frmAltaTarifa
         Me.lblTitulo.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblTitulo.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblTitulo.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblTitulo.Location = New System.Drawing.Point(2316, 2320)
+        Me.lblTitulo.Location = New System.Drawing.Point(60, 12)
         Me.lblTitulo.Name = "lblTitulo"
-        Me.lblTitulo.Size = New System.Drawing.Size(2324, 2328)
+        Me.lblTitulo.Size = New System.Drawing.Size(300, 24)
         Me.lblTitulo.TabIndex = 2332
         Me.lblTitulo.Text = "Titulo"
         '
@@ -941,9 +941,9 @@ Partial Class frmAltaTarifa
         Me.Frame4.Controls.Add(Me.fr_Zoom3)
         Me.Frame4.Controls.Add(Me.fr_Zoom2)
         Me.Frame4.Controls.Add(Me.fr_Zoom1)
-        Me.Frame4.Location = New System.Drawing.Point(2348, 2352)
+        Me.Frame4.Location = New System.Drawing.Point(700, 5)
         Me.Frame4.Name = "Frame4"
-        Me.Frame4.Size = New System.Drawing.Size(2356, 2360)
+        Me.Frame4.Size = New System.Drawing.Size(130, 40)
         Me.Frame4.TabIndex = 2364
         '
         'lbIdiomas
@@ -953,9 +953,9 @@ Partial Class frmAltaTarifa
         Me.lbIdiomas.FormattingEnabled = True
         Me.lbIdiomas.ItemHeight = 16
         Me.lbIdiomas.Items.AddRange(New Object() {"Español", "Русский", "Esti emri", "Ime", "Jméno", "Nom", "Navn"})
-        Me.lbIdiomas.Location = New System.Drawing.Point(2420, 2424)
+        Me.lbIdiomas.Location = New System.Drawing.Point(5, 5)
         Me.lbIdiomas.Name = "lbIdiomas"
-        Me.lbIdiomas.Size = New System.Drawing.Size(2428, 2432)
+        Me.lbIdiomas.Size = New System.Drawing.Size(120, 30)
         Me.lbIdiomas.TabIndex = 2436
         '
         'fr_Zoom4
@@ -963,9 +963,9 @@ Partial Class frmAltaTarifa
         Me.fr_Zoom4.BackColor = System.Drawing.Color.LightGray
         Me.fr_Zoom4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.fr_Zoom4.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.fr_Zoom4.Location = New System.Drawing.Point(2448, 2452)
+        Me.fr_Zoom4.Location = New System.Drawing.Point(95, 5)
         Me.fr_Zoom4.Name = "fr_Zoom4"
-        Me.fr_Zoom4.Size = New System.Drawing.Size(2456, 2460)
+        Me.fr_Zoom4.Size = New System.Drawing.Size(25, 25)
         Me.fr_Zoom4.TabIndex = 2464
         Me.fr_Zoom4.UseVisualStyleBackColor = False
         Me.fr_Zoom4.Visible = False
@@ -975,9 +975,9 @@ Partial Class frmAltaTarifa
         Me.fr_Zoom3.BackColor = System.Drawing.Color.Silver
         Me.fr_Zoom3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.fr_Zoom3.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.fr_Zoom3.Location = New System.Drawing.Point(2484, 2488)
+        Me.fr_Zoom3.Location = New System.Drawing.Point(65, 5)
         Me.fr_Zoom3.Name = "fr_Zoom3"
-        Me.fr_Zoom3.Size = New System.Drawing.Size(2492, 2496)
+        Me.fr_Zoom3.Size = New System.Drawing.Size(25, 25)
         Me.fr_Zoom3.TabIndex = 2500
         Me.fr_Zoom3.UseVisualStyleBackColor = False
         Me.fr_Zoom3.Visible = False
@@ -988,9 +988,9 @@ Partial Class frmAltaTarifa
         Me.fr_Zoom2.FlatAppearance.BorderColor = System.Drawing.Color.Red
         Me.fr_Zoom2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.fr_Zoom2.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.fr_Zoom2.Location = New System.Drawing.Point(2520, 2524)
+        Me.fr_Zoom2.Location = New System.Drawing.Point(35, 5)
         Me.fr_Zoom2.Name = "fr_Zoom2"
-        Me.fr_Zoom2.Size = New System.Drawing.Size(2528, 2532)
+        Me.fr_Zoom2.Size = New System.Drawing.Size(25, 25)
         Me.fr_Zoom2.TabIndex = 2536
         Me.fr_Zoom2.UseVisualStyleBackColor = False
         Me.fr_Zoom2.Visible = False
@@ -1000,9 +1000,9 @@ Partial Class frmAltaTarifa
         Me.fr_Zoom1.BackColor = System.Drawing.Color.Gray
         Me.fr_Zoom1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.fr_Zoom1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.fr_Zoom1.Location = New System.Drawing.Point(2556, 2560)
+        Me.fr_Zoom1.Location = New System.Drawing.Point(5, 5)
         Me.fr_Zoom1.Name = "fr_Zoom1"
-        Me.fr_Zoom1.Size = New System.Drawing.Size(2564, 2568)
+        Me.fr_Zoom1.Size = New System.Drawing.Size(25, 25)
         Me.fr_Zoom1.TabIndex = 2572
         Me.fr_Zoom1.UseVisualStyleBackColor = False
         Me.fr_Zoom1.Visible = False
@@ -1011,9 +1011,9 @@ Partial Class frmAltaTarifa
         '
         Me.Bandera.Image = CType(resources.GetObject("Bandera.Image"), System.Drawing.Image)
         Me.Bandera.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Bandera.Location = New System.Drawing.Point(2588, 2592)
+        Me.Bandera.Location = New System.Drawing.Point(840, 10)
         Me.Bandera.Name = "Bandera"
-        Me.Bandera.Size = New System.Drawing.Size(2596, 2600)
+        Me.Bandera.Size = New System.Drawing.Size(40, 30)
         Me.Bandera.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.Bandera.TabIndex = 2608
         Me.Bandera.TabStop = False
@@ -1026,9 +1026,9 @@ Partial Class frmAltaTarifa
         Me.frHijo.Controls.Add(Me.frNombre)
         Me.frHijo.Controls.Add(Me.cmdAceptarNombre)
         Me.frHijo.Controls.Add(Me.fr_SeparacionH1)
-        Me.frHijo.Location = New System.Drawing.Point(2628, 2632)
+        Me.frHijo.Location = New System.Drawing.Point(10, 50)
         Me.frHijo.Name = "frHijo"
-        Me.frHijo.Size = New System.Drawing.Size(2636, 2640)
+        Me.frHijo.Size = New System.Drawing.Size(880, 540)
         Me.frHijo.TabIndex = 2644
         '
         'Button1
@@ -1038,9 +1038,9 @@ Partial Class frmAltaTarifa
         Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Button1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Button1.Location = New System.Drawing.Point(2672, 2676)
+        Me.Button1.Location = New System.Drawing.Point(10, 485)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(2680, 2684)
+        Me.Button1.Size = New System.Drawing.Size(120, 45)
         Me.Button1.TabIndex = 2688
         Me.Button1.Text = "Cancelar"
         Me.Button1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1054,9 +1054,9 @@ Partial Class frmAltaTarifa
         Me.cmdCancelarNombre.Image = CType(resources.GetObject("cmdCancelarNombre.Image"), System.Drawing.Image)
         Me.cmdCancelarNombre.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmdCancelarNombre.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdCancelarNombre.Location = New System.Drawing.Point(2728, 2732)
+        Me.cmdCancelarNombre.Location = New System.Drawing.Point(750, 485)
         Me.cmdCancelarNombre.Name = "cmdCancelarNombre"
-        Me.cmdCancelarNombre.Size = New System.Drawing.Size(2736, 2740)
+        Me.cmdCancelarNombre.Size = New System.Drawing.Size(120, 45)
         Me.cmdCancelarNombre.TabIndex = 2744
         Me.cmdCancelarNombre.Text = "Cancelar"
         Me.cmdCancelarNombre.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1070,9 +1070,9 @@ Partial Class frmAltaTarifa
         Me.frNombre.Controls.Add(Me.dtpDesde)
         Me.frNombre.Controls.Add(Me.txtNomTarifa)
         Me.frNombre.Controls.Add(Me.Label3)
-        Me.frNombre.Location = New System.Drawing.Point(2756, 2760)
+        Me.frNombre.Location = New System.Drawing.Point(240, 150)
         Me.frNombre.Name = "frNombre"
-        Me.frNombre.Size = New System.Drawing.Size(2764, 2768)
+        Me.frNombre.Size = New System.Drawing.Size(400, 160)
         Me.frNombre.TabIndex = 2772
         '
         'Label11
@@ -1081,9 +1081,9 @@ Partial Class frmAltaTarifa
         Me.Label11.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Label11.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label11.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label11.Location = New System.Drawing.Point(2792, 2796)
+        Me.Label11.Location = New System.Drawing.Point(220, 80)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(2800, 2804)
+        Me.Label11.Size = New System.Drawing.Size(60, 16)
         Me.Label11.TabIndex = 2808
         Me.Label11.Text = "Asta"
         '
@@ -1093,9 +1093,9 @@ Partial Class frmAltaTarifa
         Me.Label10.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.Label10.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label10.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label10.Location = New System.Drawing.Point(2828, 2832)
+        Me.Label10.Location = New System.Drawing.Point(20, 80)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(2836, 2840)
+        Me.Label10.Size = New System.Drawing.Size(60, 16)
         Me.Label10.TabIndex = 2844
         Me.Label10.Text = "Desde:"
         '
@@ -1105,9 +1105,9 @@ Partial Class frmAltaTarifa
         Me.dtpHasta.CustomFormat = ""
         Me.dtpHasta.Font = New System.Drawing.Font("Arial", 8.0!)
         Me.dtpHasta.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.dtpHasta.Location = New System.Drawing.Point(2860, 2864)
+        Me.dtpHasta.Location = New System.Drawing.Point(220, 105)
         Me.dtpHasta.Name = "dtpHasta"
-        Me.dtpHasta.Size = New System.Drawing.Size(2868, 2872)
+        Me.dtpHasta.Size = New System.Drawing.Size(160, 20)
         Me.dtpHasta.TabIndex = 2876
         '
         'dtpDesde
@@ -1116,19 +1116,19 @@ Partial Class frmAltaTarifa
         Me.dtpDesde.CustomFormat = ""
         Me.dtpDesde.Font = New System.Drawing.Font("Arial", 8.0!)
         Me.dtpDesde.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.dtpDesde.Location = New System.Drawing.Point(2892, 2896)
+        Me.dtpDesde.Location = New System.Drawing.Point(20, 105)
         Me.dtpDesde.Name = "dtpDesde"
-        Me.dtpDesde.Size = New System.Drawing.Size(2900, 2904)
+        Me.dtpDesde.Size = New System.Drawing.Size(160, 20)
         Me.dtpDesde.TabIndex = 2908
         '
         'txtNomTarifa
         '
         Me.txtNomTarifa.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.txtNomTarifa.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtNomTarifa.Location = New System.Drawing.Point(2932, 2936)
+        Me.txtNomTarifa.Location = New System.Drawing.Point(20, 40)
         Me.txtNomTarifa.MaxLength = 60
         Me.txtNomTarifa.Name = "txtNomTarifa"
-        Me.txtNomTarifa.Size = New System.Drawing.Size(2944, 2948)
+        Me.txtNomTarifa.Size = New System.Drawing.Size(360, 16)
         Me.txtNomTarifa.TabIndex = 2952
         Me.txtNomTarifa.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
@@ -1138,9 +1138,9 @@ Partial Class frmAltaTarifa
         Me.Label3.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.Label3.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.Label3.Location = New System.Drawing.Point(2984, 2988)
+        Me.Label3.Location = New System.Drawing.Point(20, 15)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(2992, 2996)
+        Me.Label3.Size = New System.Drawing.Size(150, 16)
         Me.Label3.TabIndex = 3000
         Me.Label3.Text = "Nombre de la tarifa:"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1152,9 +1152,9 @@ Partial Class frmAltaTarifa
         Me.cmdAceptarNombre.Image = CType(resources.GetObject("cmdAceptarNombre.Image"), System.Drawing.Image)
         Me.cmdAceptarNombre.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmdAceptarNombre.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.cmdAceptarNombre.Location = New System.Drawing.Point(3032, 3036)
+        Me.cmdAceptarNombre.Location = New System.Drawing.Point(620, 485)
         Me.cmdAceptarNombre.Name = "cmdAceptarNombre"
-        Me.cmdAceptarNombre.Size = New System.Drawing.Size(3040, 3044)
+        Me.cmdAceptarNombre.Size = New System.Drawing.Size(120, 45)
         Me.cmdAceptarNombre.TabIndex = 3048
         Me.cmdAceptarNombre.Text = "Aceptar"
         Me.cmdAceptarNombre.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1163,9 +1163,9 @@ Partial Class frmAltaTarifa
         'fr_SeparacionH1
         '
         Me.fr_SeparacionH1.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.fr_SeparacionH1.Location = New System.Drawing.Point(3060, 3064)
+        Me.fr_SeparacionH1.Location = New System.Drawing.Point(10, 475)
         Me.fr_SeparacionH1.Name = "fr_SeparacionH1"
-        Me.fr_SeparacionH1.Size = New System.Drawing.Size(3068, 3072)
+        Me.fr_SeparacionH1.Size = New System.Drawing.Size(860, 2)
         Me.fr_SeparacionH1.TabIndex = 3076
         '
         'LblInfo_Zoom2
@@ -1173,9 +1173,9 @@ Partial Class frmAltaTarifa
         Me.LblInfo_Zoom2.AutoSize = True
         Me.LblInfo_Zoom2.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.LblInfo_Zoom2.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.LblInfo_Zoom2.Location = New System.Drawing.Point(3088, 3092)
+        Me.LblInfo_Zoom2.Location = New System.Drawing.Point(60, 30)
         Me.LblInfo_Zoom2.Name = "LblInfo_Zoom2"
-        Me.LblInfo_Zoom2.Size = New System.Drawing.Size(3096, 3100)
+        Me.LblInfo_Zoom2.Size = New System.Drawing.Size(300, 20)
         Me.LblInfo_Zoom2.TabIndex = 3104
         Me.LblInfo_Zoom2.Text = "No pulse en este botón.Ha seleccionado Bulgaria y el botón 2 es para acceder al id" &
     "ioma ruso. Podemos comunicarnos en ruso tocando los botones de 3 a 6"
@@ -1187,9 +1187,9 @@ Partial Class frmAltaTarifa
         Me.lblInfo_bandera.AutoSize = True
         Me.lblInfo_bandera.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.lblInfo_bandera.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.lblInfo_bandera.Location = New System.Drawing.Point(3124, 3128)
+        Me.lblInfo_bandera.Location = New System.Drawing.Point(60, 30)
         Me.lblInfo_bandera.Name = "lblInfo_bandera"
-        Me.lblInfo_bandera.Size = New System.Drawing.Size(3132, 3136)
+        Me.lblInfo_bandera.Size = New System.Drawing.Size(300, 20)
         Me.lblInfo_bandera.TabIndex = 3140
         Me.lblInfo_bandera.Text = "Esta es la bandera del idioma que ha seleccionado"
         Me.lblInfo_bandera.Visible = False
@@ -1199,9 +1199,9 @@ Partial Class frmAltaTarifa
         Me.LblInfo_Zoom1.AutoSize = True
         Me.LblInfo_Zoom1.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.LblInfo_Zoom1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.LblInfo_Zoom1.Location = New System.Drawing.Point(3156, 3160)
+        Me.LblInfo_Zoom1.Location = New System.Drawing.Point(60, 30)
         Me.LblInfo_Zoom1.Name = "LblInfo_Zoom1"
-        Me.LblInfo_Zoom1.Size = New System.Drawing.Size(3164, 3168)
+        Me.LblInfo_Zoom1.Size = New System.Drawing.Size(300, 20)
         Me.LblInfo_Zoom1.TabIndex = 3172
         Me.LblInfo_Zoom1.Text = "Estos son los botones que debe pulsar para comunicarse en ruso"
         Me.LblInfo_Zoom1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1212,9 +1212,9 @@ Partial Class frmAltaTarifa
         Me.LblInfo_Zoom4.AutoSize = True
         Me.LblInfo_Zoom4.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.LblInfo_Zoom4.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.LblInfo_Zoom4.Location = New System.Drawing.Point(3192, 3196)
+        Me.LblInfo_Zoom4.Location = New System.Drawing.Point(60, 30)
         Me.LblInfo_Zoom4.Name = "LblInfo_Zoom4"
-        Me.LblInfo_Zoom4.Size = New System.Drawing.Size(3200, 3204)
+        Me.LblInfo_Zoom4.Size = New System.Drawing.Size(300, 20)
         Me.LblInfo_Zoom4.TabIndex = 3208
         Me.LblInfo_Zoom4.Text = "Desde aquí puede comunicarse con la recepcionista en ruso"
         Me.LblInfo_Zoom4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1225,9 +1225,9 @@ Partial Class frmAltaTarifa
         Me.LblInfo_Zoom3.AutoSize = True
         Me.LblInfo_Zoom3.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.LblInfo_Zoom3.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.LblInfo_Zoom3.Location = New System.Drawing.Point(3228, 3232)
+        Me.LblInfo_Zoom3.Location = New System.Drawing.Point(60, 30)
         Me.LblInfo_Zoom3.Name = "LblInfo_Zoom3"
-        Me.LblInfo_Zoom3.Size = New System.Drawing.Size(3236, 3240)
+        Me.LblInfo_Zoom3.Size = New System.Drawing.Size(300, 20)
         Me.LblInfo_Zoom3.TabIndex = 3244
         Me.LblInfo_Zoom3.Text = "Entre aquí para selccionar otro país que no sea Bulgaria, Rusia, Serbia o Dinamarc" &
     "a"
@@ -1238,10 +1238,10 @@ Partial Class frmAltaTarifa
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(3268, 3272)
+        Me.ClientSize = New System.Drawing.Size(900, 600)
         Me.Controls.Add(Me.fr_cabecera)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.MinimumSize = New System.Drawing.Size(3276, 3280)
+        Me.MinimumSize = New System.Drawing.Size(640, 480)
         Me.Name = "AltaTarifas_old"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = " "

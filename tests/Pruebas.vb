@@ -62,6 +62,13 @@ Module Pruebas
 
     Sub Prueba_GuardarListaLaMuestraEnPrincipal()
         Dim dialogo As frmAltaTarifa = NuevaTarifa("Verano")
+        ' After the name step the products step is on screen: Aceptar is visible and front-most at its centre.
+        Dim centro As Drawing.Point = dialogo.cmdAceptar.PointToScreen(New Drawing.Point(dialogo.cmdAceptar.Width \ 2, dialogo.cmdAceptar.Height \ 2))
+        Dim delante As Control = dialogo
+        While delante.GetChildAtPoint(delante.PointToClient(centro), GetChildAtPointSkip.Invisible) IsNot Nothing
+            delante = delante.GetChildAtPoint(delante.PointToClient(centro), GetChildAtPointSkip.Invisible)
+        End While
+        Comprobar(dialogo.cmdAceptar.Visible AndAlso delante Is dialogo.cmdAceptar, "Aceptar on screen after the name step")
         Pulsar(dialogo, "cmdAceptar_Click")
         Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Verano'")
         Comprobar(Sql("SELECT NumProductos FROM Tarifas WHERE identificador = " & id) = 1, "product count")
