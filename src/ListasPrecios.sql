@@ -6,7 +6,7 @@ INSERT INTO parametros (precio) VALUES (1);
 CREATE TABLE Traducciones (Idioma TEXT, Texto TEXT, Traduccion TEXT);
 CREATE TABLE Colores (Clave TEXT, Equipo TEXT, Indice INTEGER);
 CREATE TABLE Dimensiones (Equipo TEXT, Ancho REAL, Alto REAL);
-CREATE TABLE ListaPrecios (IDLista INTEGER PRIMARY KEY, Nombre TEXT, Fecha TEXT, desde TEXT, hasta TEXT);
+CREATE TABLE ListaPrecios (IDLista INTEGER PRIMARY KEY, Nombre TEXT, Fecha DATETIME, desde DATETIME, hasta DATETIME);
 CREATE TABLE ListaDetalle (ID INTEGER PRIMARY KEY AUTOINCREMENT, IDLista INTEGER, TipoCategoria TEXT, idCategoria TEXT, Referencia TEXT, Precio TEXT, ConDescuento TEXT);
 CREATE TABLE ArticulosTarifas (Identificador INTEGER, Articulo TEXT);
 CREATE TABLE Proveedores (pv_codigo TEXT PRIMARY KEY, pv_nombre TEXT, pv_nombre_correcto TEXT, pv_iva TEXT, pv_calle TEXT, pv_color INTEGER);

@@ -86,11 +86,12 @@ Module Pruebas
         Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Otoño'")
         Dim dialogo As New frmAltaTarifa(id)
         dialogo.Show()
-        Comprobar(dialogo.lblNomTarifa.Text = "Otoño", "name label")
+        Comprobar(dialogo.lblNomTarifa.Text = "Otoño" AndAlso dialogo.lblDesde.Text = Format(Date.Today, "dd/MM/yyyy"), "name and date labels")
         Comprobar(dialogo.gridSeleccionados.RowCount = 1 AndAlso dialogo.gridSeleccionados.Rows(0).Cells("Precio").Value = "2,5", "selected grid")
         Pulsar(dialogo, "cmdAceptar_Click")
         Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 1, "details replaced")
         Comprobar(Sql("SELECT COUNT(*) FROM ListaPrecios WHERE IDLista = " & id) = 1, "header replaced")
+        Comprobar(Sql("SELECT date(desde) FROM ListaPrecios WHERE IDLista = " & id) = Date.Today.ToString("yyyy-MM-dd"), "dates kept")
     End Sub
 
     Sub Prueba_EliminarBorraCabeceraYLineas()
