@@ -45,13 +45,12 @@ Namespace Global.Utilidades
                 i += 2
             End While
             Dim comando As New OleDb.OleDbCommand("INSERT INTO " & tabla & " (" & String.Join(",", columnas) & ") VALUES (" & String.Join(",", valores.ConvertAll(Function(v) "?")) & ")", _conexion)
-            ' As Jet does, a date column takes its text as a date: in the short date of this machine,
-            ' or as dd/MM/yyyy, the form the dialog shows a saved list's dates in.
+            ' As Jet does, a date column takes its text as a date, in the short date of this machine.
             Dim tipos As New DataTable
             Call New OleDb.OleDbDataAdapter("PRAGMA table_info(" & tabla & ")", _conexion).Fill(tipos)
             For n As Integer = 0 To valores.Count - 1
                 Dim fecha As Boolean = tipos.Select("name = '" & columnas(n) & "' AND type = 'DATETIME'").Length > 0
-                comando.Parameters.AddWithValue("?", If(fecha, CObj(Date.ParseExact(valores(n), {Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern, "dd/MM/yyyy"}, Nothing, Globalization.DateTimeStyles.None)), valores(n)))
+                comando.Parameters.AddWithValue("?", If(fecha, CObj(Date.ParseExact(valores(n), Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern, Nothing)), valores(n)))
             Next
             comando.ExecuteNonQuery()
         End Sub

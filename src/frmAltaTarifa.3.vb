@@ -13,7 +13,7 @@ Partial Public Class frmAltaTarifa
 
 #Region "Carga Inicial"
     Private Sub CargaInicial_AltaTarifa(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.KeyPreview = False
+        Me.KeyPreview = True
         ' The handler is attached here at load time rather than through a Handles clause on
         ' frmAltaTarifa_KeyDown.
         AddHandler Me.KeyDown, AddressOf frmAltaTarifa_KeyDown

@@ -14,8 +14,8 @@ Partial Public Class frmAltaTarifa
 #Region "Coookie"
 
     ''' <summary>
-    ''' Needs idTarifa set beforehand. It fills the labels from the header, with dates formatted as
-    ''' dd/MM/yyyy, and then rebuilds the grid from the detail rows.
+    ''' Needs idTarifa set beforehand. It fills the labels from the header, with dates in the
+    ''' machine's short date, and then rebuilds the grid from the detail rows.
     ''' </summary>
     Private Sub CargarCookie()
         'Obtengo todos los datos de la tarifa
@@ -25,8 +25,8 @@ Partial Public Class frmAltaTarifa
 
         If datos.Read() Then
             lblNomTarifa.Text = datos("Nombre")
-            lblDesde.Text = Format(datos("desde"), "dd/MM/yyyy")
-            lblHasta.Text = Format(datos("hasta"), "dd/MM/yyyy")
+            lblDesde.Text = Format(datos("desde"), "Short Date")
+            lblHasta.Text = Format(datos("hasta"), "Short Date")
             ' Editing starts on the products step, with the saved name and dates.
             frHijo.Visible = False
         End If

@@ -53,6 +53,8 @@ Module Pruebas
         Dim dialogo As New frmAltaTarifa(0)
         dialogo.Show()
         dialogo.txtNomTarifa.Text = nombre
+        ' 5 January 2027 reads otherwise month first, so a date kept in one form only survives the edit.
+        dialogo.dtpDesde.Value = New Date(2027, 1, 5)
         Pulsar(dialogo, "cmdAceptarNombre_Click")
         dialogo.GetType.GetMethod("gridProductos_CellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogo, New Object() {Nothing, New DataGridViewCellEventArgs(0, 0)})
         dialogo.txtNuevoPrecio.Text = "2,5"
@@ -86,12 +88,26 @@ Module Pruebas
         Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Otoño'")
         Dim dialogo As New frmAltaTarifa(id)
         dialogo.Show()
-        Comprobar(dialogo.lblNomTarifa.Text = "Otoño" AndAlso dialogo.lblDesde.Text = Format(Date.Today, "dd/MM/yyyy"), "name and date labels")
+        Comprobar(dialogo.lblNomTarifa.Text = "Otoño" AndAlso dialogo.lblDesde.Text = New Date(2027, 1, 5).ToShortDateString, "name and date labels")
         Comprobar(dialogo.gridSeleccionados.RowCount = 1 AndAlso dialogo.gridSeleccionados.Rows(0).Cells("Precio").Value = "2,5", "selected grid")
         Pulsar(dialogo, "cmdAceptar_Click")
         Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 1, "details replaced")
         Comprobar(Sql("SELECT COUNT(*) FROM ListaPrecios WHERE IDLista = " & id) = 1, "header replaced")
-        Comprobar(Sql("SELECT date(desde) FROM ListaPrecios WHERE IDLista = " & id) = Date.Today.ToString("yyyy-MM-dd"), "dates kept")
+        Comprobar(Sql("SELECT date(desde) FROM ListaPrecios WHERE IDLista = " & id) = "2027-01-05", "dates kept")
+    End Sub
+
+    Sub Prueba_F3YF4LlevanElFocoALasBusquedas()
+        Principal_()
+        Dim dialogo As New frmAltaTarifa(0)
+        dialogo.Show()
+        Pulsar(dialogo, "cmdAceptarNombre_Click")
+        dialogo.ct_buscar_c.Focus()
+        ' A key goes through the focused box's own routing, as a pressed key does.
+        Dim tecla As MethodInfo = GetType(Control).GetMethod("ProcessKeyMessage", BindingFlags.Instance Or BindingFlags.NonPublic)
+        tecla.Invoke(dialogo.ct_buscar_c, New Object() {Message.Create(dialogo.ct_buscar_c.Handle, &H100, New IntPtr(Keys.F3), IntPtr.Zero)})
+        Comprobar(dialogo.ct_buscar_n.Focused, "F3 moves the focus to the name search")
+        tecla.Invoke(dialogo.ct_buscar_n, New Object() {Message.Create(dialogo.ct_buscar_n.Handle, &H100, New IntPtr(Keys.F4), IntPtr.Zero)})
+        Comprobar(dialogo.ct_buscar_c.Focused, "F4 moves it back to the code search")
     End Sub
 
     Sub Prueba_EliminarBorraCabeceraYLineas()
