@@ -17,5 +17,4 @@ CREATE VIEW Tarifas AS SELECT IDLista AS identificador, Nombre, desde AS FechaDe
 CREATE TRIGGER BorrarTarifa INSTEAD OF DELETE ON Tarifas BEGIN DELETE FROM ListaPrecios WHERE IDLista = OLD.identificador; END;
 CREATE VIEW LineasTarifas AS SELECT IDLista AS Identificador, * FROM ListaDetalle;
 CREATE TRIGGER BorrarLineas INSTEAD OF DELETE ON LineasTarifas BEGIN DELETE FROM ListaDetalle WHERE ID = OLD.ID; END;
-CREATE VIEW ListaRangos AS SELECT * FROM ListaDetalle;
 CREATE VIEW ProductosProveedor AS SELECT c_codigo AS pp_codigo, pv_codigo, pv_nombre FROM Productos JOIN Proveedores ON pv_codigo = c_proveedor;

@@ -1,8 +1,9 @@
 ' Sets up the window for creating a customer price tariff. The Load handler runs
 ' CargarDatosIniciales, which fills the date range, reads the default price and loads the product
-' and selection grids. CargarConEspera runs that same routine on a worker thread while showing a
-' wait form, and keeps the UI responsive until the thread ends. The KeyDown handler moves focus to
-' a search box for F3 and F4 and lets every other key through.
+' and selection grids. CargarConEspera has a worker thread hand that same routine back to the UI
+' thread through Invoke while showing a wait form, and keeps the UI responsive until the thread
+' ends. The KeyDown handler moves focus to a search box for F3 and F4 and lets every other key
+' through.
 Imports Utilidades.ObtenerSimbolo
 Imports System.Drawing.Drawing2D
 Imports Utilidades
@@ -32,7 +33,8 @@ Partial Public Class frmAltaTarifa
 
         CargarDatosIniciales()
 
-        mThreadCarga = New Threading.Thread(AddressOf CargarDatosIniciales)
+        ' The routine sets controls, so the thread runs it on the UI thread, which owns them.
+        mThreadCarga = New Threading.Thread(Sub() Me.Invoke(New MethodInvoker(AddressOf CargarDatosIniciales)))
         mThreadCarga.Start()
 
         Dim frmCarga As New frmEspera(MensajeEspera, _Tamaño, _Tamaño2, ImagenEspera, ColorFondoEspera, ColorLetraEspera)

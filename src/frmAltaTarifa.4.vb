@@ -33,10 +33,10 @@ Partial Public Class frmAltaTarifa
 
         Dim consultaDetalle As String = "Select * from ListaDetalle where idLista = " + idTarifa.ToString()
 
-        ' This is a substring match on the engine name. For these four engines the detail rows are
-        ' read from ListaRangos instead of ListaDetalle.
+        ' This is a substring match on the engine name. These four engines also read the detail
+        ' rows from ListaDetalle, the table that CrearTarifa writes them to.
         If MotorBD.Contains("SqlServer") Or MotorBD.Contains("Access") Or MotorBD.Contains("MySql") Or MotorBD.Contains("SqLite") Then
-            consultaDetalle = "Select * from ListaRangos where idLista = " + idTarifa.ToString()
+            consultaDetalle = "Select * from ListaDetalle where idLista = " + idTarifa.ToString()
         End If
 
         datos = bd.ConsultaBD_DataTableReader(consultaDetalle)
@@ -46,13 +46,13 @@ Partial Public Class frmAltaTarifa
         While datos.Read()
             gridSeleccionados.Rows.Add()
             ' The row just added is the last one, at index RowCount - 1, and its cells are filled
-            ' by column name.
+            ' by column name. The detail row's ID stays in the row's Tag, out of the saved cells.
             Dim fila As DataGridViewRow = gridSeleccionados.Rows(gridSeleccionados.RowCount - 1)
             fila.Cells(columna_c_producto).Value = datos("TipoCategoria")
             fila.Cells(columna_cod_producto).Value = datos("idCategoria")
             fila.Cells(columna_descripcion).Value = datos("Referencia")
             fila.Cells(columna_precio).Value = datos("Precio")
-            fila.Cells(columna_c_producto).Value = datos("ID")
+            fila.Tag = datos("ID")
 
             If MotorBD.Contains("SqlServer") Or MotorBD.Contains("Access") Or MotorBD.Contains("MySql") Or MotorBD.Contains("SqLite") Then
                 ' Only values longer than four characters count as a code. For example, "ABCDE"
@@ -62,7 +62,7 @@ Partial Public Class frmAltaTarifa
                     fila.Cells(DB_CODCABECERA).Value = datos("ConDescuento")
                     ' This calls the overload, which may overwrite the code cell set above with the
                     ' joined row's IDcategoria.
-                    CargarCookie(datos("ID"), datos("ConDescuento"), fila)
+                    CargarCookie(idTarifa, datos("ConDescuento"), fila)
                 End If
             End If
         End While
@@ -79,7 +79,7 @@ Partial Public Class frmAltaTarifa
         Dim consulta As String
         consulta = "SELECT *" + _
                     " From ListaDetalle" + _
-                    " INNER JOIN Tarifa ON tarifas.idTarifa = Listadetalle.IDCategoria" + _
+                    " INNER JOIN Tarifa ON Tarifa.idTarifa = Listadetalle.IDCategoria" + _
                     " Where listadetalle.TipoCategoria = 'TAR'" + _
                     " AND idLista = " + idCookie.ToString() + _
                     " AND Referencia='" + Replace(codigo, "'", "''") + "'"

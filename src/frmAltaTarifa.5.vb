@@ -153,9 +153,9 @@ Partial Public Class frmAltaTarifa
                 colorProv = Drawing.Color.FromArgb(255, Drawing.Color.FromArgb(CInt(dr(bd_cProvColor))))
             Else
                 ' _indice grows by 2 for every row, colored or not, so the result depends on row
-                ' position: 1002 Mod 4 = 2 gives Khaki, and 1004 Mod 4 = 0 matches no case and
-                ' gives the default Color.
-                codigos = _indice Mod 4
+                ' position: 1002 gives 2 (Khaki), 1004 gives 3, 1006 gives 4 and 1008 gives 1, so
+                ' the buttons take the four default colors in turn.
+                codigos = (_indice \ 2) Mod 4 + 1
                 colorProv = cambiar_color_grid(codigos)
             End If
 

@@ -1,10 +1,9 @@
 ' Drives a tariff-building form: the user narrows a product grid, opens an entry panel for one
 ' product with its price, and confirms it into a second grid of chosen products. Typing a name
 ' re-filters through the BindingSource field, while Enter in the code box runs a code search.
-' Clicking a product cell fills the entry panel and keeps that row's index in lblCodProducto.Tag.
-' Confirming the panel copies its labels into a new selected row and highlights the source row by
-' that index. The validity dates switch between pickers and read-only labels through a pair of
-' buttons.
+' Clicking a product cell fills the entry panel and keeps that row in lblCodProducto.Tag.
+' Confirming the panel copies its labels into a new selected row and highlights that source row.
+' The validity dates switch between pickers and read-only labels through a pair of buttons.
 #Region " Imports "
 
 Imports System.Data.SqlClient
@@ -117,12 +116,14 @@ Partial Public Class frmAltaTarifa
     Private Sub gridProductos_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridProductos.CellClick
         Dim fila As DataGridViewRow
 
+        ' A click on a column header has a negative row index and picks no product.
+        If e.RowIndex < GRID_VACIO Then Exit Sub
         fila = gridProductos.Rows(e.RowIndex)
 
         lblCodProducto.Text = CStr(fila.Cells(DB_CODIGO).Value)
-        ' This row index is what cmdAceptarProducto_Click later uses to highlight the product, so
-        ' it refers to the row position in the grid as shown at click time.
-        lblCodProducto.Tag = e.RowIndex
+        ' This row is what cmdAceptarProducto_Click later highlights; the row itself is kept, so a
+        ' later filter or sort cannot make it point at another product.
+        lblCodProducto.Tag = fila
         txtNuevoPrecio.Text = VACIO
         lblNomProducto.Text = CStr(fila.Cells(DB_DESCRIPCION).Value)
         ' The product name is held in the Tag because cmdAceptarProducto_Click writes it to the
@@ -131,9 +132,11 @@ Partial Public Class frmAltaTarifa
         txtPrecioStandar.Text = CStr(fila.Cells(DB_PRECIO_STANDAR).Value)
         frNuevoProducto.Visible = True
         frTallas.Visible = False
-        ' Reset on every click, so a header code from an earlier product does not carry over when
-        ' this one has no colour.
+        ' Reset on every click, so a size, colour or header code from an earlier product does not
+        ' carry over when this one has none.
         frTallas.Tag = VACIO
+        lblTalla.Text = VACIO
+        lblColor.Text = VACIO
 
         ' Size and colour details appear only when the clicked column is one of the size columns;
         ' clicking any other column of the same row leaves frTallas hidden.
@@ -190,7 +193,7 @@ Partial Public Class frmAltaTarifa
         End With
 
         ' Marks the source row so the user can see which products are already in the tariff.
-        gridProductos.Rows(CInt(lblCodProducto.Tag)).DefaultCellStyle.BackColor = ObtenerColor_Resalto
+        CType(lblCodProducto.Tag, DataGridViewRow).DefaultCellStyle.BackColor = ObtenerColor_Resalto
 
         ' Ocultamos el panel
         frNuevoProducto.Visible = False
@@ -279,9 +282,9 @@ Partial Public Class frmAltaTarifa
 
     ' Evento para el Botón de Borrar
     Private Sub gridSeleccionados_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridSeleccionados.CellClick
-        ' Any click on a data row above GRID_VACIO removes that row, whichever column is clicked;
-        ' header clicks have a negative row index.
-        If e.RowIndex > GRID_VACIO Then
+        ' Any click on a data row, from GRID_VACIO on, removes that row, whichever column is
+        ' clicked; header clicks have a negative row index.
+        If e.RowIndex >= GRID_VACIO Then
             gridSeleccionados.Rows.RemoveAt(e.RowIndex)
         End If
 

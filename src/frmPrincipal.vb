@@ -45,13 +45,13 @@ Public Class frmPrincipal
     End Property
 
     ''' <summary>
-    ''' A click on the column header (RowIndex -1) leaves Index at 0, so a later modify or delete
-    ''' acts on the first row.
+    ''' A click on the column header (RowIndex -1) selects no row, so it hides the modify and
+    ''' delete buttons until a row is clicked.
     ''' </summary>
     Private Sub GRID_CellClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridPromosDescuentos.CellClick
-        ' CBool(-1) is True, so both buttons are shown on any cell click.
-        Me.cmdModificar.Visible = CBool(-1)
-        Me.cmdEliminar.Visible = CBool(-1)
+        ' CBool(0) is False, so both buttons are hidden unless a row is clicked.
+        Me.cmdModificar.Visible = CBool(0)
+        Me.cmdEliminar.Visible = CBool(0)
         Index = 0
 
         If eventArgs.RowIndex > -1 Then
@@ -74,6 +74,10 @@ Public Class frmPrincipal
             cConexion.con.Delete_BD_Local("LineasTarifas", cConexion.cTablaDestino, cConexion.campoclave, "Identificador = " & gridPromosDescuentos.Rows(Index).Cells("identificador").Value)
             cConexion.con.Delete_BD_Local("ArticulosTarifas", cConexion.cTablaDestino, cConexion.campoclave, "Identificador = " & gridPromosDescuentos.Rows(Index).Cells("identificador").Value)
             CargarTarifas()
+            ' The reloaded grid has no row selected, and Index may lie past its end, so both
+            ' buttons wait for a row to be clicked.
+            Me.cmdModificar.Visible = CBool(0)
+            Me.cmdEliminar.Visible = CBool(0)
         End If
     End Sub
 

@@ -25,8 +25,8 @@ Module Pruebas
         If Not condicion Then Throw New Exception(mensaje)
     End Sub
 
-    Private Sub Pulsar(ByVal formulario As Object, ByVal manejador As String)
-        formulario.GetType.GetMethod(manejador, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(formulario, New Object() {Nothing, EventArgs.Empty})
+    Private Sub Pulsar(ByVal formulario As Object, ByVal manejador As String, Optional ByVal argumentos As EventArgs = Nothing)
+        formulario.GetType.GetMethod(manejador, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(formulario, New Object() {Nothing, If(argumentos, EventArgs.Empty)})
     End Sub
 
     Private Function Sql(ByVal consulta As String) As Object
@@ -56,7 +56,7 @@ Module Pruebas
         ' 5 January 2027 reads otherwise month first, so a date kept in one form only survives the edit.
         dialogo.dtpDesde.Value = New Date(2027, 1, 5)
         Pulsar(dialogo, "cmdAceptarNombre_Click")
-        dialogo.GetType.GetMethod("gridProductos_CellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogo, New Object() {Nothing, New DataGridViewCellEventArgs(0, 0)})
+        Pulsar(dialogo, "gridProductos_CellClick", New DataGridViewCellEventArgs(0, 0))
         dialogo.txtNuevoPrecio.Text = "2,5"
         Pulsar(dialogo, "cmdAceptarProducto_Click")
         Return dialogo
@@ -71,6 +71,8 @@ Module Pruebas
             delante = delante.GetChildAtPoint(delante.PointToClient(centro), GetChildAtPointSkip.Invisible)
         End While
         Comprobar(dialogo.cmdAceptar.Visible AndAlso delante Is dialogo.cmdAceptar, "Aceptar on screen after the name step")
+        ' A click on a column header of the product grid picks no product.
+        Pulsar(dialogo, "gridProductos_CellClick", New DataGridViewCellEventArgs(0, -1))
         Pulsar(dialogo, "cmdAceptar_Click")
         Dim id As Long = Sql("SELECT IDLista FROM ListaPrecios WHERE Nombre = 'Verano'")
         Comprobar(Sql("SELECT NumProductos FROM Tarifas WHERE identificador = " & id) = 1, "product count")
@@ -94,6 +96,13 @@ Module Pruebas
         Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 1, "details replaced")
         Comprobar(Sql("SELECT COUNT(*) FROM ListaPrecios WHERE IDLista = " & id) = 1, "header replaced")
         Comprobar(Sql("SELECT date(desde) FROM ListaPrecios WHERE IDLista = " & id) = "2027-01-05", "dates kept")
+        Comprobar(Sql("SELECT TipoCategoria FROM ListaDetalle WHERE IDLista = " & id) = "Manzana", "product name kept")
+    End Sub
+
+    Sub Prueba_QuitarProductoElegido()
+        Dim dialogo As frmAltaTarifa = NuevaTarifa("Quitar")
+        Pulsar(dialogo, "gridSeleccionados_CellClick", New DataGridViewCellEventArgs(0, 0))
+        Comprobar(dialogo.gridSeleccionados.RowCount = 0, "first chosen product removed")
     End Sub
 
     Sub Prueba_F3YF4LlevanElFocoALasBusquedas()
@@ -118,6 +127,9 @@ Module Pruebas
         Next
         Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 0, "lines deleted")
         Comprobar(Sql("SELECT COUNT(*) FROM Tarifas WHERE identificador = " & id) = 0, "header deleted")
+        ' A click on the grid's column header selects no list to delete or modify.
+        Pulsar(principal, "GRID_CellClick", New DataGridViewCellEventArgs(0, -1))
+        Comprobar(Not principal.cmdEliminar.Visible AndAlso Not principal.cmdModificar.Visible, "no list selected")
     End Sub
 
     Sub Prueba_FiltrosDeNombreYProveedor()
