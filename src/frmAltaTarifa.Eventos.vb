@@ -41,7 +41,7 @@ Partial Public Class frmAltaTarifa
 
         ' Until the BindingSource has a data source there is nothing to filter, so the function
         ' returns SIN_CONTADOR and leaves both grids untouched.
-        If c9b2e60a630e731b3e51573ecef9eadf9.DataSource Is Nothing Then
+        If bs.DataSource Is Nothing Then
             Return SIN_CONTADOR
         End If
 
@@ -69,12 +69,12 @@ Partial Public Class frmAltaTarifa
                     End If
             End Select
 
-            c9b2e60a630e731b3e51573ecef9eadf9.Filter = Filtro
+            bs.Filter = Filtro
 
             ' Rebinding the grid makes it show the filtered view, and Count then gives the number
             ' of rows that pass the filter.
-            gridProductos.DataSource = c9b2e60a630e731b3e51573ecef9eadf9.DataSource
-            Return c9b2e60a630e731b3e51573ecef9eadf9.Count
+            gridProductos.DataSource = bs.DataSource
+            Return bs.Count
         Catch ex As Exception
         End Try
 
@@ -87,8 +87,6 @@ Partial Public Class frmAltaTarifa
 
 
 #Region "DEFINICIONES"
-
-    Dim c9b2e60a630e731b3e51573ecef9eadf9 As BindingSource
 
 #End Region
 

@@ -1,11 +1,10 @@
-' The dialog's start-up: builds the controls, joins the grid's binding sources, and loads the
-' products, the supplier buttons and, when editing, the saved list.
+' The dialog's start-up: builds the controls, creates the product grid's binding source, and loads
+' the products, the supplier buttons and, when editing, the saved list.
 Partial Public Class frmAltaTarifa
 
     Private Sub InicializarVariables()
         InitializeComponent()
         bs = New BindingSource
-        c9b2e60a630e731b3e51573ecef9eadf9 = bs
     End Sub
 
     ''' <summary>
