@@ -23,13 +23,13 @@ Partial Public Class frmAltaTarifa
     End Sub
 
     Private Sub CargarConEspera()
-        Dim _Tamaño As Point
-        Dim _Tamaño2 As Size
+        Dim _Posicion As Point
+        Dim _Tamaño As Size
 
         ' The wait form's top is placed at one 7.5th of the products panel height, so a height of
         ' 300 gives a top of 40; CInt rounds any fraction to the nearest integer.
-        _Tamaño = New Point(0, CInt(frProductos.Height / 7.5))
-        _Tamaño2 = New Size(frProductos.Width, 185)
+        _Posicion = New Point(0, CInt(frProductos.Height / 7.5))
+        _Tamaño = New Size(frProductos.Width, 185)
 
         CargarDatosIniciales()
 
@@ -37,7 +37,7 @@ Partial Public Class frmAltaTarifa
         mThreadCarga = New Threading.Thread(Sub() Me.Invoke(New MethodInvoker(AddressOf CargarDatosIniciales)))
         mThreadCarga.Start()
 
-        Dim frmCarga As New frmEspera(MensajeEspera, _Tamaño, _Tamaño2, ImagenEspera, ColorFondoEspera, ColorLetraEspera)
+        Dim frmCarga As New frmEspera(MensajeEspera, _Posicion, _Tamaño, ImagenEspera, ColorFondoEspera, ColorLetraEspera)
         frmCarga.Show()
 
         Dim bEjecutando As Boolean = False

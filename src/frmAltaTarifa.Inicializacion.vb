@@ -11,7 +11,7 @@ Partial Public Class frmAltaTarifa
     ''' modo 1 loads the products and the supplier buttons.
     ''' </summary>
     Private Sub CargaInicial(ByVal modo As Integer)
-        Fill_Grid5()
+        Fill_GridProductos()
         Crear_Proveedores_Lista()
     End Sub
 
@@ -27,11 +27,11 @@ Partial Public Class frmAltaTarifa
     End Sub
 
     Private Sub BuscarProductoPorCodigo()
-        Fill_Grid6()
+        Fill_GridBusqueda()
     End Sub
 
     Private Sub BorrarFallosGrid()
-        Fill_Grid5()
+        Fill_GridProductos()
     End Sub
 
 End Class

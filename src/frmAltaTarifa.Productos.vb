@@ -1,10 +1,11 @@
 ' Loads product lines into gridProductos and builds the touch panel of supplier buttons that
-' filter it. Fill_Grid5 loads every line and Fill_Grid6 loads the lines matching the search box.
-' Both fill one DataSet table in two passes and bind both the grid and the BindingSource bs to it.
+' filter it. Fill_GridProductos loads every line and Fill_GridBusqueda loads the lines matching the
+' search box. Both fill one DataSet table in two passes and bind both the grid and the
+' BindingSource bs to it.
 ' Users holding one of four levels get an extra joined query and name-correction passes, while
 ' others get only the plain line query. Crear_Proveedores_Lista builds a leading catch-all button
 ' plus one button per supplier, and each button's ClickBoton event goes to
-' mostrar_gastos_X_Proveedor, which reads the button's Valor to choose the filter code.
+' mostrar_productos_X_Proveedor, which reads the button's Valor to choose the filter code.
 Imports System.Data.OleDb
 
 Partial Public Class frmAltaTarifa
@@ -16,7 +17,7 @@ Partial Public Class frmAltaTarifa
     ''' </summary>
     Private bs As BindingSource
 
-    Private Sub Fill_Grid5()
+    Private Sub Fill_GridProductos()
         ' Or does not short-circuit, so all four Contains checks run; a user matching none of
         ' these levels takes the Else branch.
         If nivelUsuario.Contains(nivelAdmin) Or nivelUsuario.Contains(nivelGerente) Or nivelUsuario.Contains(nivelEnc) Or nivelUsuario.Contains(nivelUsu) Then 'agregado
@@ -68,9 +69,9 @@ Partial Public Class frmAltaTarifa
     End Sub
 
     ''' <summary>
-    ''' Same two-pass load as Fill_Grid5, restricted by the text in ct_buscar_c.
+    ''' Same two-pass load as Fill_GridProductos, restricted by the text in ct_buscar_c.
     ''' </summary>
-    Private Sub Fill_Grid6()
+    Private Sub Fill_GridBusqueda()
         If nivelUsuario.Contains(nivelAdmin) Or nivelUsuario.Contains(nivelGerente) Or nivelUsuario.Contains(nivelEnc) Or nivelUsuario.Contains(nivelUsu) Then 'agregado
             'CONSULTA
             Dim consulta As String = bd_fecha & "select " & bd_cLinVtasG & ", " & bd_cLiNombreLinVtasG & " from " & bd_tclVtasG & " join " & bd_tcbs & " on " & bd_tcbsCodProv & " = " & bd_cLinVtasG & " join " & bd_tcbd & " on " & bd_cbdPK & " = " & bd_cbsCodBD & " where " & bd_cLiNombreLinVtasG & " LIKE ? OR " & bd_tcbsCodProv & " like ? OR " & bd_cProvNombre & " like ? order by " & bd_cLiNombreLinVtasG
@@ -140,9 +141,9 @@ Partial Public Class frmAltaTarifa
         colorProv = cambiar_color_grid(codigos)
         objpanel_Prov = CrearObjetoPanel(Nothing, colorProv, bd_todoProv)
         ' The shared constantes.objGeneral object marks this button, and
-        ' mostrar_gastos_X_Proveedor recognizes it by reference.
+        ' mostrar_productos_X_Proveedor recognizes it by reference.
         objpanel_Prov.Valor = constantes.objGeneral
-        AddHandler objpanel_Prov.ClickBoton, AddressOf mostrar_gastos_X_Proveedor
+        AddHandler objpanel_Prov.ClickBoton, AddressOf mostrar_productos_X_Proveedor
         mis_botones.Add(objpanel_Prov)
         _indice += 2
         ' Each reader row becomes one button, in reader order.
@@ -167,7 +168,7 @@ Partial Public Class frmAltaTarifa
             'coloco qué valor tendrá ese objeto
             objpanel_Prov.Valor = prov
 
-            AddHandler objpanel_Prov.ClickBoton, AddressOf mostrar_gastos_X_Proveedor
+            AddHandler objpanel_Prov.ClickBoton, AddressOf mostrar_productos_X_Proveedor
 
             'añado este objeto a la lista
             mis_botones.Add(objpanel_Prov)
@@ -220,7 +221,7 @@ Partial Public Class frmAltaTarifa
     ''' <summary>
     ''' Handles every button's ClickBoton; e is used as the ObjetoPanel that was touched.
     ''' </summary>
-    Private Sub mostrar_gastos_X_Proveedor(ByVal sender, ByVal e)
+    Private Sub mostrar_productos_X_Proveedor(ByVal sender, ByVal e)
         Dim obj As New PanelTactil.ObjetoPanel
         obj = e
 
