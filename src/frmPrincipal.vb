@@ -48,7 +48,7 @@ Public Class frmPrincipal
     ''' A click on the column header (RowIndex -1) selects no row, so it hides the modify and
     ''' delete buttons until a row is clicked.
     ''' </summary>
-    Private Sub GRID_CellClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridPromosDescuentos.CellClick
+    Private Sub gridPromosDescuentos_CellClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridPromosDescuentos.CellClick
         ' CBool(0) is False, so both buttons are hidden unless a row is clicked.
         Me.cmdModificar.Visible = CBool(0)
         Me.cmdEliminar.Visible = CBool(0)
@@ -140,7 +140,7 @@ Public Class frmPrincipal
     ''' Opens the regional settings form without blocking, handing it the same shared connection,
     ''' identifiers, resizer and language.
     ''' </summary>
-    Private Sub Bandera_Click1(sender As Object, e As EventArgs) Handles Bandera.Click
+    Private Sub Bandera_Click(sender As Object, e As EventArgs) Handles Bandera.Click
         Dim frm_Idiomas As New ConfRegional.frm_Principal(cConexion.Conexion, cConexion.discoHD, cConexion.procesador, cConexion.clsR, cConexion.cIdioma)
         frm_Idiomas.Show()
     End Sub
@@ -160,10 +160,9 @@ Public Class frmPrincipal
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles ImagenTitulo clicks and reveals lblDll with the executing
-    ''' assembly's short name.
+    ''' A click on ImagenTitulo also reveals lblDll with the executing assembly's short name.
     ''' </summary>
-    Private Sub lblDll_Click(sender As Object, e As EventArgs) Handles ImagenTitulo.Click
+    Private Sub MostrarNombreDll(sender As Object, e As EventArgs) Handles ImagenTitulo.Click
         lblDll.Text = System.Reflection.Assembly.GetExecutingAssembly.GetName.Name
         lblDll.Visible = True
     End Sub
@@ -344,7 +343,7 @@ Public Class frmPrincipal
     ''' Runs once, since it disables itself first, then shrinks Frame4 to end 40 pixels above the
     ''' language list.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrIdiomas.Tick
+    Private Sub tmrIdiomas_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrIdiomas.Tick
         tmrIdiomas.Enabled = False
         Frame4.Height = lbIdiomas.Top - 40
     End Sub

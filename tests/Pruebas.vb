@@ -128,7 +128,7 @@ Module Pruebas
         Comprobar(Sql("SELECT COUNT(*) FROM ListaDetalle WHERE IDLista = " & id) = 0, "lines deleted")
         Comprobar(Sql("SELECT COUNT(*) FROM Tarifas WHERE identificador = " & id) = 0, "header deleted")
         ' A click on the grid's column header selects no list to delete or modify.
-        Pulsar(principal, "GRID_CellClick", New DataGridViewCellEventArgs(0, -1))
+        Pulsar(principal, "gridPromosDescuentos_CellClick", New DataGridViewCellEventArgs(0, -1))
         Comprobar(Not principal.cmdEliminar.Visible AndAlso Not principal.cmdModificar.Visible, "no list selected")
     End Sub
 
