@@ -49,15 +49,15 @@ Public Class frmPrincipal
     ''' delete buttons until a row is clicked.
     ''' </summary>
     Private Sub gridPromosDescuentos_CellClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridPromosDescuentos.CellClick
-        ' CBool(0) is False, so both buttons are hidden unless a row is clicked.
-        Me.cmdModificar.Visible = CBool(0)
-        Me.cmdEliminar.Visible = CBool(0)
+        ' Both buttons stay hidden unless a row is clicked.
+        Me.cmdModificar.Visible = False
+        Me.cmdEliminar.Visible = False
         Index = 0
 
         If eventArgs.RowIndex > -1 Then
             Index = eventArgs.RowIndex
-            Me.cmdModificar.Visible = CBool(-1)
-            Me.cmdEliminar.Visible = CBool(-1)
+            Me.cmdModificar.Visible = True
+            Me.cmdEliminar.Visible = True
         End If
 
     End Sub
@@ -76,17 +76,16 @@ Public Class frmPrincipal
             CargarTarifas()
             ' The reloaded grid has no row selected, and Index may lie past its end, so both
             ' buttons wait for a row to be clicked.
-            Me.cmdModificar.Visible = CBool(0)
-            Me.cmdEliminar.Visible = CBool(0)
+            Me.cmdModificar.Visible = False
+            Me.cmdEliminar.Visible = False
         End If
     End Sub
 
     Private Sub cmdModificar_Click(sender As Object, e As EventArgs) Handles cmdModificar.Click
-        ' Passes the selected id to the dialog; cmdNueva passes 0 instead. A dialog result of 1
-        ' (DialogResult.OK) is the only case that reloads the grid.
+        ' Passes the selected id to the dialog; cmdNueva passes 0 instead. Only DialogResult.OK
+        ' reloads the grid.
         Dim frmTarifas As New frmAltaTarifa(CLng(gridPromosDescuentos.Rows(Index).Cells("identificador").Value))
-        Dim ResDialogo As Integer = frmTarifas.ShowDialog
-        If ResDialogo = 1 Then CargarTarifas()
+        If frmTarifas.ShowDialog = DialogResult.OK Then CargarTarifas()
     End Sub
 
     Public Sub PantallaInicial()
@@ -114,8 +113,7 @@ Public Class frmPrincipal
 
     Private Sub cmdNueva_Click(sender As Object, e As EventArgs) Handles cmdNueva.Click
         Dim frmTarifas As New frmAltaTarifa(0)
-        Dim ResDialogo As Integer = frmTarifas.ShowDialog
-        If ResDialogo = 1 Then CargarTarifas()
+        If frmTarifas.ShowDialog = DialogResult.OK Then CargarTarifas()
     End Sub
 
     Private Sub frmPrincipal_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
