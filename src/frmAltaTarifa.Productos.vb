@@ -50,7 +50,7 @@ Partial Public Class frmAltaTarifa
                     Dim provnombre As String = ""
                     provnombre = IIf(IsDBNull(dr("PROVEEDOR DE LINEA")), "", dr("PROVEEDOR DE LINEA"))
                     If provnombre.Length = 0 Then provnombre = dr(bd_cLinVtasG)
-                    dr(bd_cProvNombreCorrecto) = IIf(provnombre.Length = 0, "", provnombre)
+                    dr(bd_cProvNombreCorrecto) = provnombre
                 End If
             Next
             Me.gridProductos.DataSource = dt.Tables(bd_taux)
@@ -103,7 +103,7 @@ Partial Public Class frmAltaTarifa
                     Dim provnombre As String = ""
                     provnombre = IIf(IsDBNull(dr("PROVEEDOR DE LINEA")), "", dr("PROVEEDOR DE LINEA"))
                     If provnombre.Length = 0 Then provnombre = dr(bd_cLinVtasG)
-                    dr(bd_cProvNombreCorrecto) = IIf(provnombre.Length = 0, "", provnombre)
+                    dr(bd_cProvNombreCorrecto) = provnombre
                 End If
             Next
             Me.gridProductos.DataSource = dt.Tables(bd_taux)
@@ -174,7 +174,7 @@ Partial Public Class frmAltaTarifa
             mis_botones.Add(objpanel_Prov)
 
             'aumento en 2 el índice ya que el indice que me sobre será el color del proveedor personalizado (si es que tiene), de lo contrario usara uno de los 4 existentes por defecto
-            _indice += 1 * 2
+            _indice += 2
         End While
 
         'ahora tengo la lista de objetos, los coloco en el control
@@ -222,8 +222,7 @@ Partial Public Class frmAltaTarifa
     ''' Handles every button's ClickBoton; e is used as the ObjetoPanel that was touched.
     ''' </summary>
     Private Sub mostrar_productos_X_Proveedor(ByVal sender, ByVal e)
-        Dim obj As New PanelTactil.ObjetoPanel
-        obj = e
+        Dim obj As PanelTactil.ObjetoPanel = e
 
         'obtengo el codigo comun del proveedor tocado
         Dim valorCodigo As String

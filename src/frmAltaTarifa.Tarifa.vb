@@ -47,7 +47,7 @@ Partial Public Class frmAltaTarifa
             gridSeleccionados.Rows.Add()
             ' The row just added is the last one, at index RowCount - 1, and its cells are filled
             ' by column name. The detail row's ID stays in the row's Tag, out of the saved cells.
-            Dim fila As DataGridViewRow = gridSeleccionados.Rows(gridSeleccionados.RowCount - 1)
+            Dim fila As DataGridViewRow = gridSeleccionados.Rows(gridSeleccionados.RowCount - FILA_AUX)
             fila.Cells(columna_c_producto).Value = datos("TipoCategoria")
             fila.Cells(columna_cod_producto).Value = datos("idCategoria")
             fila.Cells(columna_descripcion).Value = datos("Referencia")
@@ -197,14 +197,14 @@ Partial Public Class frmAltaTarifa
 
     ''' <summary>
     ''' Copies the inputs into the labels that CrearTarifa later reads, then hides the name step and
-    ''' leaves the products step on screen. The 0 converts to False.
+    ''' leaves the products step on screen.
     ''' </summary>
     Private Sub cmdAceptarNombre_Click(sender As Object, e As EventArgs) Handles cmdAceptarNombre.Click
         lblNomTarifa.Text = txtNomTarifa.Text
         lblDesde.Text = dtpDesde.Value.ToShortDateString
         lblHasta.Text = dtpHasta.Value.ToShortDateString
 
-        frHijo.Visible = 0
+        frHijo.Visible = False
         frProductos.Visible = True
 
     End Sub
