@@ -1,4 +1,4 @@
-' One test a job of the two windows, run by Main on the program's own databases beside it.
+' Tests of what the two windows do, run by Main on the program's own databases beside it.
 Imports System.Reflection
 Imports ListasPrecios
 
@@ -36,7 +36,7 @@ Module Pruebas
     End Function
 
     ' Starts the main window as the program does, once for all tests.
-    Private Function Principal_() As frmPrincipal
+    Private Function AbrirPrincipal() As frmPrincipal
         If principal Is Nothing Then
             principal = New frmPrincipal()
             principal.Show()
@@ -49,7 +49,7 @@ Module Pruebas
     End Function
 
     Private Function NuevaTarifa(ByVal nombre As String) As frmAltaTarifa
-        Principal_()
+        AbrirPrincipal()
         Dim dialogo As New frmAltaTarifa(0)
         dialogo.Show()
         dialogo.txtNomTarifa.Text = nombre
@@ -106,7 +106,7 @@ Module Pruebas
     End Sub
 
     Sub Prueba_F3YF4LlevanElFocoALasBusquedas()
-        Principal_()
+        AbrirPrincipal()
         Dim dialogo As New frmAltaTarifa(0)
         dialogo.Show()
         Pulsar(dialogo, "cmdAceptarNombre_Click")
@@ -133,7 +133,7 @@ Module Pruebas
     End Sub
 
     Sub Prueba_FiltrosDeNombreYProveedor()
-        Principal_()
+        AbrirPrincipal()
         Dim dialogo As New frmAltaTarifa(0)
         dialogo.Show()
         Comprobar(dialogo.Filtrar_DataGridView(NOMBRE_PRODUCTO, "Pera") = 1, "name filter")
@@ -143,7 +143,7 @@ Module Pruebas
     End Sub
 
     Sub Prueba_RegistroConComillas()
-        Principal_()
+        AbrirPrincipal()
         cConexion.con.Insert_BD_Local("ListaPrecios", "IDLista='900',Nombre='O''Brien, y=''x'''", "", "", "")
         Comprobar(Sql("SELECT Nombre FROM ListaPrecios WHERE IDLista = 900") = "O'Brien, y='x'", "quoted values")
     End Sub
@@ -151,15 +151,15 @@ Module Pruebas
     Sub Prueba_PrecioSoloNumerico()
         Dim caja As New TextBox With {.Text = "2" & Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator & "55"}
         caja.SelectionStart = caja.Text.Length
-        Dim comprobar_ As New Utilidades.Comprobaciones
-        Comprobar(comprobar_.textoNumerico("a"c, caja, 2) = Chr(0), "letter refused")
-        Comprobar(comprobar_.textoNumerico("7"c, caja, 2) = Chr(0), "third decimal refused")
+        Dim comprobaciones As New Utilidades.Comprobaciones
+        Comprobar(comprobaciones.textoNumerico("a"c, caja, 2) = Chr(0), "letter refused")
+        Comprobar(comprobaciones.textoNumerico("7"c, caja, 2) = Chr(0), "third decimal refused")
         caja.SelectionStart = 0
-        Comprobar(comprobar_.textoNumerico("7"c, caja, 2) = "7"c, "digit before separator")
+        Comprobar(comprobaciones.textoNumerico("7"c, caja, 2) = "7"c, "digit before separator")
     End Sub
 
     Sub Prueba_ColoresSeGuardanPorEquipo()
-        Dim formulario As frmPrincipal = Principal_()
+        Dim formulario As frmPrincipal = AbrirPrincipal()
         Pulsar(formulario, "fr_Zoom2_Click")
         Comprobar(formulario.fr_cabecera.BackColor = Drawing.Color.SteelBlue AndAlso Sql("SELECT Indice FROM Colores") = 1, "scheme changed and kept")
     End Sub
