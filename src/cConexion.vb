@@ -33,12 +33,6 @@ Public Module cConexion
         End Get
     End Property
 
-    Public ReadOnly Property frmppal As Utilidades.ConexionBD
-        Get
-            Return con
-        End Get
-    End Property
-
     Public ReadOnly Property utilidadesBD As Utilidades.ConexionBD
         Get
             Return con

@@ -69,7 +69,7 @@ Partial Public Class frmAltaTarifa
         Dim strSql As String
 
         strSql = "Select precio from parametros"
-        dtrDatos = frmppal.ConsultaBD_DataTableReader(strSql)
+        dtrDatos = bd.ConsultaBD_DataTableReader(strSql)
 
         ' Only the first row of parametros is read, and a NULL price becomes 0. If the query
         ' returns no row, PrecioDefecto keeps whatever value it already had.
